@@ -21,8 +21,8 @@ Partial Class FrmH1208SA_設定
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.CntFP = New cntFkeyPanel86.cntFkeyPanel86()
-        Me.CntHP = New cntHaedPanel86.cntHeadPanel86()
+        Me.CntFP = New cntFkeyPanel.cntFkeyPanel()
+        Me.CntHP = New cntHaedPanel.cntHeadPanel()
         Me.SuspendLayout()
         '
         'CntFP
@@ -56,6 +56,6 @@ Partial Class FrmH1208SA_設定
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents CntFP As cntFkeyPanel86.cntFkeyPanel86
-    Friend WithEvents CntHP As cntHaedPanel86.cntHeadPanel86
+    Friend WithEvents CntFP As cntFkeyPanel.cntFkeyPanel
+    Friend WithEvents CntHP As cntHaedPanel.cntHeadPanel
 End Class

@@ -39,17 +39,17 @@ Partial Public Class mFrmH1208SA
 			txtSI75.TabStop = (.mintTabStop <> 0)
 			' Two characters are enough for the 0-99 range enforced below.
 			txtSI75.MaxLength = 2
-			txtSI75.WelvolorMaxByte = 2
+			txtSI75.NnsMaxByte = 2
 
 
 			gudtItmNM(i) = .mstrName
 			mudtItemNM(i) = .mstrMemo2
 
 			With txtSI75
-				.WelvolorMode = 1
-				.WelvolorMaxValue = 99
-				.WelvolorMinValue = 0
-				.WelvolorMsg = "入力は 0-99 です。"
+				.NnsMode = 1
+				.NnsMaxValue = 99
+				.NnsMinValue = 0
+				.NnsMsg = "入力は 0-99 です。"
 			End With
 		End With
 	End Sub
@@ -69,16 +69,16 @@ Partial Public Class mFrmH1208SA
 			txtSI76.Tag = .mintTag
 			txtSI76.TabStop = (.mintTabStop <> 0)
 			txtSI76.MaxLength = 2
-			txtSI76.WelvolorMaxByte = 2
+			txtSI76.NnsMaxByte = 2
 
 			gudtItmNM(i) = .mstrName
 			mudtItemNM(i) = .mstrMemo2
 
 			With txtSI76
-				.WelvolorMode = 1
-				.WelvolorMaxValue = 99
-				.WelvolorMinValue = 0
-				.WelvolorMsg = "入力は 0-99 です。"
+				.NnsMode = 1
+				.NnsMaxValue = 99
+				.NnsMinValue = 0
+				.NnsMsg = "入力は 0-99 です。"
 			End With
 		End With
 	End Sub
@@ -100,16 +100,16 @@ Partial Public Class mFrmH1208SA
 			txtSI77.TabStop = (.mintTabStop <> 0)
 			' One character matches the 0-9 range.
 			txtSI77.MaxLength = 1
-			txtSI77.WelvolorMaxByte = 1
+			txtSI77.NnsMaxByte = 1
 
 			gudtItmNM(i) = .mstrName
 			mudtItemNM(i) = .mstrMemo2
 
 			With txtSI77
-				.WelvolorMode = 1
-				.WelvolorMaxValue = 9
-				.WelvolorMinValue = 0
-				.WelvolorMsg = "入力は 0-9 です。"
+				.NnsMode = 1
+				.NnsMaxValue = 9
+				.NnsMinValue = 0
+				.NnsMsg = "入力は 0-9 です。"
 			End With
 		End With
 	End Sub
@@ -132,18 +132,18 @@ Partial Public Class mFrmH1208SA
 			' Five characters fit the widest value, for example "99.99": two digits, the point and
 			' two decimals.
 			txtSI78.MaxLength = 5
-			txtSI78.WelvolorMaxByte = 5
+			txtSI78.NnsMaxByte = 5
 
 
 			gudtItmNM(i) = .mstrName
 			mudtItemNM(i) = .mstrMemo2
 
 			With txtSI78
-				.WelvolorMode = 1
-				.WelvolorMaxValue = 99.99D
-				.WelvolorDecimal = 2
-				.WelvolorMinValue = 0
-				.WelvolorMsg = "入力は 0-99.99 です。"
+				.NnsMode = 1
+				.NnsMaxValue = 99.99D
+				.NnsDecimal = 2
+				.NnsMinValue = 0
+				.NnsMsg = "入力は 0-99.99 です。"
 			End With
 		End With
 	End Sub
@@ -164,16 +164,16 @@ Partial Public Class mFrmH1208SA
 			txtSI79.Tag = .mintTag
 			txtSI79.TabStop = (.mintTabStop <> 0)
 			txtSI79.MaxLength = 2
-			txtSI79.WelvolorMaxByte = 2
+			txtSI79.NnsMaxByte = 2
 
 			gudtItmNM(i) = .mstrName
 			mudtItemNM(i) = .mstrMemo2
 
 			With txtSI79
-				.WelvolorMode = 1
-				.WelvolorMaxValue = 99
-				.WelvolorMinValue = 0
-				.WelvolorMsg = "入力は 0-99 です。"
+				.NnsMode = 1
+				.NnsMaxValue = 99
+				.NnsMinValue = 0
+				.NnsMsg = "入力は 0-99 です。"
 			End With
 		End With
 	End Sub
@@ -194,16 +194,16 @@ Partial Public Class mFrmH1208SA
 			txtSI80.Tag = .mintTag
 			txtSI80.TabStop = (.mintTabStop <> 0)
 			txtSI80.MaxLength = 2
-			txtSI80.WelvolorMaxByte = 2
+			txtSI80.NnsMaxByte = 2
 
 			gudtItmNM(i) = .mstrName
 			mudtItemNM(i) = .mstrMemo2
 
 			With txtSI80
-				.WelvolorMode = 1
-				.WelvolorMaxValue = 99
-				.WelvolorMinValue = 0
-				.WelvolorMsg = "入力は 0-99 です。"
+				.NnsMode = 1
+				.NnsMaxValue = 99
+				.NnsMinValue = 0
+				.NnsMsg = "入力は 0-99 です。"
 			End With
 		End With
 	End Sub
@@ -227,7 +227,7 @@ Partial Public Class mFrmH1208SA
 			.Tag = mudt項目Data(i).mintTag
 			.TabStop = (mudt項目Data(i).mintTabStop <> 0)
 			.MaxLength = 4
-			.WelvolorMaxByte = 4
+			.NnsMaxByte = 4
 		End With
 
 		With lblSANCHINM
@@ -258,7 +258,7 @@ Partial Public Class mFrmH1208SA
 			.Tag = mudt項目Data(i).mintTag
 			.TabStop = (mudt項目Data(i).mintTabStop <> 0)
 			.MaxLength = 4
-			.WelvolorMaxByte = 4
+			.NnsMaxByte = 4
 		End With
 
 		With lblUbumonNM

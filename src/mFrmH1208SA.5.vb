@@ -423,7 +423,7 @@ Partial Public Class mFrmH1208SA
 
     End Sub
 
-    Private Sub Txt漢字_WelvolorFurigana(ByVal strFurigana As String)
+    Private Sub Txt漢字_WelvolorFurigana(ByVal strFurigana As String) Handles txtNM.NnsFurigana, txtSI31.NnsFurigana
 
         Dim struni As String
         Dim intTag As Integer

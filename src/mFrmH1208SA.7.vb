@@ -202,7 +202,7 @@ Partial Public Class mFrmH1208SA
             txtSI79.Text = Format(CInt(mudt項目Data(79).mstrNewSet), "0")
             txtSI80.Text = Format(CInt(mudt項目Data(80).mstrNewSet), "0")
 
-            txtSANCHICD.Text = Format(CInt(mudt項目Data(82).mstrNewSet), "0")
+            txtSANCHICD.Text = Format(CInt(mudt項目Data(81).mstrNewSet), "0")
             txtUbumonCD.Text = Format(CInt(mudt項目Data(82).mstrNewSet), "0")
 
 
