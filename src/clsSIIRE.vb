@@ -113,7 +113,7 @@ Namespace clsSIIRE
         Public Function fnc仕入先_get() As Boolean
             Dim dt As DataTable = fncSQL_Read(mcnnMate, "SELECT * FROM m_siire WHERE kaisya = @p0 AND cd = @p1", mudtSIIRE(0).mintKAISYA, mudtSIIRE(0).mintCD)
             If dt.Rows.Count = 0 Then Return False
-            Dim obj As Object = mudtSIIRE(0)
+            Dim obj As ValueType = mudtSIIRE(0)
             For Each fld As FieldInfo In mfldData
                 fld.SetValue(obj, Convert.ChangeType(dt.Rows(0)(fnc列名(fld)), fld.FieldType))
             Next

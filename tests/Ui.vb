@@ -1,0 +1,145 @@
+Imports System.Reflection
+
+''' <summary>
+''' 画面を動かすテストの共通処理：メイン画面を開く、キーを押す、モーダル画面に答える。
+''' </summary>
+Friend Module Ui
+
+    Private ReadOnly mReplies As New Queue(Of Action(Of Form))
+    Private WithEvents mTimer As Timer
+    ''' <summary>開いたモーダル画面（メッセージボックスは本文）を開いた順に記録する。</summary>
+    Friend ReadOnly Seen As New List(Of String)
+
+    ''' <summary>共通オブジェクトを作り直し、メイン画面を表示する（サインインまで済む）。</summary>
+    ''' <summary>プログラムのフォルダ（テストではテストホストのフォルダ）へ設定と画面定義を置く。</summary>
+    Friend Sub CopyIni()
+        Dim strTo As String = IO.Path.Combine(Application.StartupPath, "INI")
+        IO.Directory.CreateDirectory(strTo)
+        For Each strFile As String In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "INI"))
+            IO.File.Copy(strFile, IO.Path.Combine(strTo, IO.Path.GetFileName(strFile)), True)
+        Next
+    End Sub
+
+    Friend Const DB As String = "Host=localhost;Database=h1208sa;Username=h1208sa;Password=h1208sa"
+
+    ''' <summary>テストの始めに一度、データベースを初期データに戻す。</summary>
+    Sub New()
+        DbValue(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/DB/H1208SA.sql")))
+    End Sub
+
+    ''' <summary>データベースの値を一つ読む。</summary>
+    Friend Function DbValue(ByVal strSQL As String) As Object
+        Using cnn As New Npgsql.NpgsqlConnection(DB)
+            cnn.Open()
+            Using cmd As New Npgsql.NpgsqlCommand(strSQL, cnn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Friend Function Open() As mFrmH1208SA
+        CopyIni()
+        NnsTextBox.NnsTextBox.NnsErrValueSh = False
+        Seen.Clear()
+        mReplies.Clear()
+        Answer()
+        sub共通オブジェクト作成()
+        Dim f As New mFrmH1208SA
+        f.Show()
+        f.Activate()
+        Pump()
+        Return f
+    End Function
+
+    Friend Sub Pump(Optional ByVal intMs As Integer = 150)
+        Dim dtEnd As Date = Now.AddMilliseconds(intMs)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While Now < dtEnd
+    End Sub
+
+    Friend Function Ctl(ByVal f As Control, ByVal strName As String) As Control
+        Return f.Controls.Find(strName, True)(0)
+    End Function
+
+    ''' <summary>コントロールの保護メソッド（OnKeyDown など）を呼ぶ。</summary>
+    Friend Sub Raise(ByVal c As Control, ByVal strMethod As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(strMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
+        Pump(50)
+    End Sub
+
+    Friend Sub Key(ByVal c As Control, ByVal k As Keys)
+        Raise(c, "OnKeyDown", New KeyEventArgs(k))
+    End Sub
+
+    ''' <summary>Shift を押したまま F キーを押す（F1 は F13）。</summary>
+    Friend Sub ShiftKey(ByVal f As Form, ByVal k As Keys)
+        Key(f, Keys.ShiftKey Or Keys.Shift)
+        Key(f, k Or Keys.Shift)
+        Raise(f, "OnKeyUp", New KeyEventArgs(Keys.ShiftKey))
+    End Sub
+
+    ''' <summary>ボックスに入力して Enter で次の項目へ進む。</summary>
+    Friend Sub Enter(ByVal f As Control, ByVal strName As String, ByVal strText As String)
+        Dim c As Control = Ctl(f, strName)
+        c.Focus()
+        Pump(30)
+        c.Text = strText
+        Key(c, Keys.Return)
+    End Sub
+
+    ''' <summary>次に開くモーダル画面へ、開いた順に答える。答えの無い画面は閉じて記録する。</summary>
+    Friend Sub Answer(ByVal ParamArray replies() As Action(Of Form))
+        For Each r As Action(Of Form) In replies
+            mReplies.Enqueue(r)
+        Next
+        If mTimer Is Nothing Then
+            mTimer = New Timer With {.Interval = 50}
+            mTimer.Start()
+        End If
+    End Sub
+
+    ''' <summary>メッセージボックスの OK・はい。</summary>
+    Friend ReadOnly Ok As Action(Of Form) = Sub(d) Press(d, Keys.Return)
+    Friend ReadOnly No As Action(Of Form) = Sub(d) Press(d, Keys.N)
+
+    ''' <summary>ダイアログにキーを送る（メッセージボックスはボタンを押す）。</summary>
+    Friend Sub Press(ByVal d As Form, ByVal k As Keys)
+        Dim btn As Button = Nothing
+        For Each c As Control In d.Controls
+            If TypeOf c Is Button AndAlso (k = Keys.Return AndAlso (c.Text.Contains("OK") Or c.Text.Contains("Yes") Or c.Text.Contains("はい")) OrElse k = Keys.N AndAlso (c.Text.Contains("No") Or c.Text.Contains("いいえ"))) Then btn = c
+        Next
+        If btn IsNot Nothing Then
+            btn.PerformClick()
+        Else
+            Raise(d, "OnKeyDown", New KeyEventArgs(k))
+        End If
+    End Sub
+
+    ''' <summary>ダイアログのボックスに入力して Enter。</summary>
+    Friend Function Type(ByVal strName As String, ByVal strText As String) As Action(Of Form)
+        Return Sub(d)
+                   Ctl(d, strName).Text = strText
+                   Press(d, Keys.Return)
+               End Sub
+    End Function
+
+    Private Sub mTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mTimer.Tick
+        For Each fm As Form In Application.OpenForms
+            If fm.Modal AndAlso fm.Visible Then
+                mTimer.Stop()
+                Dim fld As FieldInfo = fm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Seen.Add(If(fld Is Nothing, fm.Text, CStr(fld.GetValue(fm))))
+                If mReplies.Count > 0 Then
+                    mReplies.Dequeue()(fm)
+                Else
+                    fm.Close()
+                End If
+                mTimer.Start()
+                Exit For
+            End If
+        Next
+    End Sub
+
+End Module
