@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Reflection
 
 ''' <summary>
@@ -117,26 +118,47 @@ Friend Module Ui
         End If
     End Sub
 
-    ''' <summary>ダイアログのボックスに入力して Enter。</summary>
-    Friend Function Type(ByVal strName As String, ByVal strText As String) As Action(Of Form)
+    ''' <summary>ダイアログの n 番目のテキストボックスに入力して Enter。</summary>
+    Friend Function Type(ByVal intBox As Integer, ByVal strText As String) As Action(Of Form)
         Return Sub(d)
-                   Ctl(d, strName).Text = strText
+                   d.Controls.OfType(Of TextBox)().ElementAt(intBox).Text = strText
                    Press(d, Keys.Return)
                End Sub
     End Function
 
+    ''' <summary>一覧画面でコードの行をダブルクリックする。</summary>
+    Friend Function Pick(ByVal strCode As String) As Action(Of Form)
+        Return Sub(d)
+                   Dim lvw As ListView = d.Controls.OfType(Of ListView)().First()
+                   lvw.Items.Cast(Of ListViewItem)().First(Function(it) it.Text = strCode).Selected = True
+                   Raise(lvw, "OnDoubleClick", EventArgs.Empty)
+               End Sub
+    End Function
+
+    Friend ReadOnly Cancel As Action(Of Form) = Sub(d) Raise(d, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+
+    Private ReadOnly mHandling As New HashSet(Of Form)
+
+    ''' <summary>いちばん上の、まだ答えていないモーダル画面に答える（答えの中で開く画面にも次の刻みで答える）。</summary>
     Private Sub mTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mTimer.Tick
-        For Each fm As Form In Application.OpenForms
+        For intF As Integer = Application.OpenForms.Count - 1 To 0 Step -1
+            Dim fm As Form = Application.OpenForms(intF)
             If fm.Modal AndAlso fm.Visible Then
-                mTimer.Stop()
+                If mHandling.Contains(fm) Then Exit For
+                mHandling.Add(fm)
                 Dim fld As FieldInfo = fm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Seen.Add(If(fld Is Nothing, fm.Text, CStr(fld.GetValue(fm))))
-                If mReplies.Count > 0 Then
-                    mReplies.Dequeue()(fm)
-                Else
-                    fm.Close()
-                End If
-                mTimer.Start()
+                Dim reply As Action(Of Form) = If(mReplies.Count > 0, mReplies.Dequeue(), Sub(d) d.Close())
+                ' 刻みの外で答える（答えの中で開く画面にも、次の刻みで答えられるように）
+                fm.BeginInvoke(Sub()
+                                   Try
+                                       reply(fm)
+                                   Catch ex As Exception
+                                       Seen.Add("ERROR " & ex.Message)
+                                       fm.Close()
+                                   End Try
+                                   mHandling.Remove(fm)
+                               End Sub)
                 Exit For
             End If
         Next
