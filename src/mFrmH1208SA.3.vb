@@ -74,7 +74,7 @@ Partial Public Class mFrmH1208SA
         gobjBumon = Nothing
     End Sub
     ''' <summary>
-    ''' Both start-up checks only show a message and return, so a failure skips the helper wiring,
+    ''' Both start-up checks show a message and end the program, so a failure skips the helper wiring,
     ''' the settings load and the tab owner-draw set-up below.
     ''' </summary>
     Private Sub mFrmH1208SA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -101,12 +101,14 @@ Partial Public Class mFrmH1208SA
         '---     psb共通開始
         If gobjCommDB.pfc共通開始(Nothing) = False Then
             MsgBox("プログラム開始できませんでした。強制終了します。")
+            End
             Exit Sub
         End If
 
         '--- DBOpen();
         If gobjCommDB.pfcDBOpen() = False Then
             MsgBox("データベースに接続できませんでした。強制終了します。")
+            End
             Exit Sub
         End If
 
