@@ -18,11 +18,11 @@ Namespace clsTANTO
         Public mlngTANTO As Long
 
         Public Function fncTANTO_Check() As Boolean
-            Dim dt As DataTable = fncSQL_Read(mcnnMate, "SELECT tanto_nm, password, level FROM m_tanto WHERE kaisya = @p0 AND tanto_cd = @p1", mintKAISYA, mlngCD)
-            If dt.Rows.Count = 0 Then Return False
-            mstrTANTO_Name = dt.Rows(0)(0)
-            mintPassWord = dt.Rows(0)(1)
-            mintLevel = dt.Rows(0)(2)
+            Dim dr As DataRow = fncSQL_Row(mcnnMate, "SELECT tanto_nm, password, level FROM m_tanto WHERE kaisya = @p0 AND tanto_cd = @p1", mintKAISYA, mlngCD)
+            If dr Is Nothing Then Return False
+            mstrTANTO_Name = dr(0)
+            mintPassWord = dr(1)
+            mintLevel = dr(2)
             Return True
         End Function
     End Class
@@ -41,10 +41,10 @@ Namespace clsZIPMF
         Public mudtZIPMF(0) As Data
 
         Public Function fnc郵便番号_get() As Boolean
-            Dim dt As DataTable = fncSQL_Read(mcnnMate, "SELECT nm1, nm2 FROM m_zip WHERE zip_cd = @p0", mudtZIPMF(0).mintCD)
-            If dt.Rows.Count = 0 Then Return False
-            mudtZIPMF(0).mstrNM1 = dt.Rows(0)(0)
-            mudtZIPMF(0).mstrNM2 = dt.Rows(0)(1)
+            Dim dr As DataRow = fncSQL_Row(mcnnMate, "SELECT nm1, nm2 FROM m_zip WHERE zip_cd = @p0", mudtZIPMF(0).mintCD)
+            If dr Is Nothing Then Return False
+            mudtZIPMF(0).mstrNM1 = dr(0)
+            mudtZIPMF(0).mstrNM2 = dr(1)
             Return True
         End Function
     End Class
@@ -69,17 +69,17 @@ Namespace clsSNAME
 
         Public Function fncその他名_get() As Boolean
             With mudtSNAME(0)
-                Dim dt As DataTable = fncSQL_Read(mcnnMate, "SELECT value2 FROM m_sname WHERE kaisya = @p0 AND main = @p1 AND sub = @p2", .mintKAISYA, .mintMAIN, .mlngSUB)
-                If dt.Rows.Count = 0 Then Return False
-                .mdecVALUE2 = dt.Rows(0)(0)
+                Dim dr As DataRow = fncSQL_Row(mcnnMate, "SELECT value2 FROM m_sname WHERE kaisya = @p0 AND main = @p1 AND sub = @p2", .mintKAISYA, .mintMAIN, .mlngSUB)
+                If dr Is Nothing Then Return False
+                .mdecVALUE2 = dr(0)
             End With
             Return True
         End Function
 
         Public Function fncSname_Check() As Boolean
-            Dim dt As DataTable = fncSQL_Read(mcnnMate, "SELECT sname FROM m_sname WHERE kaisya = @p0 AND main = @p1 AND sub = @p2", mintKaisya, mintMain, mlngSub)
-            If dt.Rows.Count = 0 Then Return False
-            mstrSname_Name = dt.Rows(0)(0)
+            Dim dr As DataRow = fncSQL_Row(mcnnMate, "SELECT sname FROM m_sname WHERE kaisya = @p0 AND main = @p1 AND sub = @p2", mintKaisya, mintMain, mlngSub)
+            If dr Is Nothing Then Return False
+            mstrSname_Name = dr(0)
             Return True
         End Function
     End Class
@@ -94,9 +94,9 @@ Namespace clsBUMON
         Public mstrBumon_Name As String
 
         Public Function fncBumon_Check() As Boolean
-            Dim dt As DataTable = fncSQL_Read(mcnnMate, "SELECT bumon_nm FROM m_bumon WHERE kaisya = @p0 AND bumon_cd = @p1", mintKaisya, mintCd)
-            If dt.Rows.Count = 0 Then Return False
-            mstrBumon_Name = dt.Rows(0)(0)
+            Dim dr As DataRow = fncSQL_Row(mcnnMate, "SELECT bumon_nm FROM m_bumon WHERE kaisya = @p0 AND bumon_cd = @p1", mintKaisya, mintCd)
+            If dr Is Nothing Then Return False
+            mstrBumon_Name = dr(0)
             Return True
         End Function
     End Class

@@ -111,11 +111,11 @@ Namespace clsSIIRE
 
         '会社・コードの仕入先を mudtSIIRE(0) に読む
         Public Function fnc仕入先_get() As Boolean
-            Dim dt As DataTable = fncSQL_Read(mcnnMate, "SELECT * FROM m_siire WHERE kaisya = @p0 AND cd = @p1", mudtSIIRE(0).mintKAISYA, mudtSIIRE(0).mintCD)
-            If dt.Rows.Count = 0 Then Return False
+            Dim dr As DataRow = fncSQL_Row(mcnnMate, "SELECT * FROM m_siire WHERE kaisya = @p0 AND cd = @p1", mudtSIIRE(0).mintKAISYA, mudtSIIRE(0).mintCD)
+            If dr Is Nothing Then Return False
             Dim obj As ValueType = mudtSIIRE(0)
             For Each fld As FieldInfo In mfldData
-                fld.SetValue(obj, Convert.ChangeType(dt.Rows(0)(fnc列名(fld)), fld.FieldType))
+                fld.SetValue(obj, Convert.ChangeType(dr(fnc列名(fld)), fld.FieldType))
             Next
             mudtSIIRE(0) = obj
             Return True
@@ -158,9 +158,9 @@ Namespace clsSIIRE
         End Sub
 
         Public Function fncSIIRE_Check() As Boolean
-            Dim dt As DataTable = fncSQL_Read(mcnnMate, "SELECT nm FROM m_siire WHERE kaisya = @p0 AND cd = @p1", mintKAISYA, mintCD)
-            If dt.Rows.Count = 0 Then Return False
-            mstrSIIRE_Name = dt.Rows(0)(0)
+            Dim dr As DataRow = fncSQL_Row(mcnnMate, "SELECT nm FROM m_siire WHERE kaisya = @p0 AND cd = @p1", mintKAISYA, mintCD)
+            If dr Is Nothing Then Return False
+            mstrSIIRE_Name = dr(0)
             Return True
         End Function
 

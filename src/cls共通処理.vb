@@ -90,18 +90,18 @@ Namespace cls共通処理
         End Sub
 
         Public Sub pfcGetSysdate()
-            Dim dt As DataTable = fncSQL_Read(mcnnMate, "SELECT to_char(now(), 'YYYYMMDD'), to_char(now(), 'HH24MISS')")
-            mintSYSDATE = dt.Rows(0)(0)
-            mintSYSDATE_Time = dt.Rows(0)(1)
+            Dim dr As DataRow = fncSQL_Row(mcnnMate, "SELECT to_char(now(), 'YYYYMMDD'), to_char(now(), 'HH24MISS')")
+            mintSYSDATE = dr(0)
+            mintSYSDATE_Time = dr(1)
         End Sub
 
         'メッセージテーブルから n1, n2 番のメッセージを取得する
         Public Function FncGET_MSG(ByVal intNo1 As Integer, ByVal intNo2 As Integer) As Boolean
-            Dim dt1 As DataTable = fncSQL_Read(mcnnMate, "SELECT msg FROM m_msg WHERE msg_no = @p0", intNo1)
-            Dim dt2 As DataTable = fncSQL_Read(mcnnMate, "SELECT msg FROM m_msg WHERE msg_no = @p0", intNo2)
-            If dt1.Rows.Count = 0 Or dt2.Rows.Count = 0 Then Return False
-            mstrMsg_1 = dt1.Rows(0)(0)
-            mstrMsg_2 = dt2.Rows(0)(0)
+            Dim dr1 As DataRow = fncSQL_Row(mcnnMate, "SELECT msg FROM m_msg WHERE msg_no = @p0", intNo1)
+            Dim dr2 As DataRow = fncSQL_Row(mcnnMate, "SELECT msg FROM m_msg WHERE msg_no = @p0", intNo2)
+            If dr1 Is Nothing Or dr2 Is Nothing Then Return False
+            mstrMsg_1 = dr1(0)
+            mstrMsg_2 = dr2(0)
             Return True
         End Function
 
@@ -120,6 +120,12 @@ Friend Module ModSQL
             dt.Load(Rd)
         End Using
         Return dt
+    End Function
+
+    '1 行目（無ければ Nothing）
+    Friend Function fncSQL_Row(ByVal cnn As NpgsqlConnection, ByVal strSQL As String, ByVal ParamArray objPrm() As Object) As DataRow
+        Dim dt As DataTable = fncSQL_Read(cnn, strSQL, objPrm)
+        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0))
     End Function
 
     Friend Function fncSQL_Exec(ByVal cnn As NpgsqlConnection, ByVal strSQL As String, ByVal ParamArray objPrm() As Object) As Integer

@@ -8,7 +8,7 @@ Namespace H1060MT
     '   郵便番号と住所２行を m_zip に登録する。Enter:登録 Esc:取消
     '************************************************************
     Public Class frmH1060MT
-        Inherits System.Windows.Forms.Form
+        Inherits frmDialog
 
         Public intMODE As Integer
         Public intZip_CD As Integer
@@ -22,10 +22,6 @@ Namespace H1060MT
         Public Sub New()
             Me.Text = "郵便番号登録（Enter:登録 Esc:取消）"
             Me.ClientSize = New Size(480, 110)
-            Me.StartPosition = FormStartPosition.CenterParent
-            Me.KeyPreview = True
-            Me.MinimizeBox = False
-            Me.MaximizeBox = False
             Dim strCaption() As String = {"郵便番号", "住所１", "住所２"}
             Dim txt() As TextBox = {txtZip, txtName1, txtName2}
             For i As Integer = 0 To 2
@@ -48,20 +44,13 @@ Namespace H1060MT
             txtName1.Select()
         End Sub
 
-        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-            MyBase.OnKeyDown(e)
-            Select Case e.KeyCode
-                Case Keys.Escape
-                    Me.Close()
-                Case Keys.Return
-                    e.SuppressKeyPress = True
-                    If intMODE = 1 Then
-                        fncSQL_Exec(gobjCommDB.mcnnMate, "INSERT INTO m_zip (zip_cd, nm1, nm2) VALUES (@p0, @p1, @p2)", intZip_CD, Trim(txtName1.Text), Trim(txtName2.Text))
-                    End If
-                    strZip_Name_1 = txtName1.Text
-                    strZip_Name_2 = txtName2.Text
-                    Me.Close()
-            End Select
+        Protected Overrides Sub sub確定()
+            If intMODE = 1 Then
+                fncSQL_Exec(gobjCommDB.mcnnMate, "INSERT INTO m_zip (zip_cd, nm1, nm2) VALUES (@p0, @p1, @p2)", intZip_CD, Trim(txtName1.Text), Trim(txtName2.Text))
+            End If
+            strZip_Name_1 = txtName1.Text
+            strZip_Name_2 = txtName2.Text
+            Me.Close()
         End Sub
 
     End Class

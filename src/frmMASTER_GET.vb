@@ -11,7 +11,7 @@ Namespace frmMASTER_GET
     '   5:部門。Enter・ダブルクリックで選択、Esc で取消。
     '************************************************************
     Public Class frmMASTER_GET
-        Inherits System.Windows.Forms.Form
+        Inherits frmDialog
 
         Public mcnnMate As NpgsqlConnection
         Public mobjCmn As cls共通処理.mcls共通処理
@@ -41,21 +41,11 @@ Namespace frmMASTER_GET
         Public Sub New()
             Me.Text = "検索"
             Me.ClientSize = New Size(520, 420)
-            Me.StartPosition = FormStartPosition.CenterParent
-            Me.KeyPreview = True
-            Me.MinimizeBox = False
-            Me.MaximizeBox = False
             mlblCond1.SetBounds(8, 10, 100, 22)
             mtxtCond1_From.SetBounds(110, 8, 100, 22)
             mtxtCond1_To.SetBounds(220, 8, 100, 22)
+            subList初期化(lvwList, "コード", 100, "名称", 200, "名称２", 180)
             With lvwList
-                .View = View.Details
-                .FullRowSelect = True
-                .MultiSelect = False
-                .HideSelection = False
-                .Columns.Add("コード", 100)
-                .Columns.Add("名称", 200)
-                .Columns.Add("名称２", 180)
                 .Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
                 .SetBounds(8, 40, 504, 372)
             End With
@@ -93,27 +83,15 @@ Namespace frmMASTER_GET
                 Case Else
                     Exit Sub
             End Select
-            Dim dt As DataTable = fncSQL_Read(mcnnMate, strSQL, mintInKaisya, CLng(Val(mtxtCond1_From.Text)), CLng(Val(mtxtCond1_To.Text)), mintInMasterSub)
-            lvwList.Items.Clear()
-            For Each dr As DataRow In dt.Rows
-                lvwList.Items.Add(New ListViewItem(New String() {dr(0), dr(1), dr(2)}))
-            Next
-            If lvwList.Items.Count > 0 Then lvwList.Items(0).Selected = True : lvwList.Items(0).Focused = True
+            subList表示(lvwList, fncSQL_Read(mcnnMate, strSQL, mintInKaisya, CLng(Val(mtxtCond1_From.Text)), CLng(Val(mtxtCond1_To.Text)), mintInMasterSub))
         End Sub
 
-        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-            MyBase.OnKeyDown(e)
-            Select Case e.KeyCode
-                Case Keys.Escape
-                    Me.Close()
-                Case Keys.Return
-                    If lvwList.Focused Then
-                        sub選択()
-                    Else
-                        sub一覧表示()  '条件で再検索
-                    End If
-                    e.SuppressKeyPress = True
-            End Select
+        Protected Overrides Sub sub確定()
+            If lvwList.Focused Then
+                sub選択()
+            Else
+                sub一覧表示()  '条件で再検索
+            End If
         End Sub
 
         Private Sub lvwList_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lvwList.DoubleClick

@@ -5,7 +5,7 @@ Option Explicit On
 '機能：パスワード入力（数字）  Enter:確定 Esc:取消
 '************************************************************
 Public Class frmPassWord
-    Inherits System.Windows.Forms.Form
+    Inherits frmDialog
 
     Public mintPassWord As Integer
 
@@ -14,10 +14,6 @@ Public Class frmPassWord
     Public Sub New()
         Me.Text = "パスワード"
         Me.ClientSize = New Size(240, 40)
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.KeyPreview = True
-        Me.MinimizeBox = False
-        Me.MaximizeBox = False
         txtPassWord.UseSystemPasswordChar = True
         txtPassWord.MaxLength = 9
         txtPassWord.SetBounds(8, 8, 224, 22)
@@ -32,16 +28,9 @@ Public Class frmPassWord
         txtPassWord.Select()
     End Sub
 
-    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-        MyBase.OnKeyDown(e)
-        Select Case e.KeyCode
-            Case Keys.Escape
-                Me.Close()
-            Case Keys.Return
-                e.SuppressKeyPress = True
-                mintPassWord = Val(txtPassWord.Text)
-                Me.Close()
-        End Select
+    Protected Overrides Sub sub確定()
+        mintPassWord = Val(txtPassWord.Text)
+        Me.Close()
     End Sub
 
 End Class

@@ -11,7 +11,7 @@ Namespace frmSIIRE_Out
     '   1:有効な項目を項目名の見出し付きで CSV に出力する（会社 0 は全社）。
     '************************************************************
     Public Class mFrmSIIRE_OUT
-        Inherits System.Windows.Forms.Form
+        Inherits frmDialog
 
         Public mintInMode As Integer
         Public mintInMaster As Integer
@@ -32,23 +32,11 @@ Namespace frmSIIRE_Out
 
         Public Sub New()
             Me.ClientSize = New Size(560, 420)
-            Me.StartPosition = FormStartPosition.CenterParent
-            Me.KeyPreview = True
-            Me.MinimizeBox = False
-            Me.MaximizeBox = False
             mlblCond1.SetBounds(8, 10, 100, 22)
             mtxtCond1.SetBounds(110, 8, 300, 22)
             mtxtPath.SetBounds(110, 8, 440, 22)
-            With lvwList
-                .View = View.Details
-                .FullRowSelect = True
-                .MultiSelect = False
-                .HideSelection = False
-                .Columns.Add("コード", 90)
-                .Columns.Add("仕入先名", 240)
-                .Columns.Add("カナ名", 200)
-                .SetBounds(8, 40, 544, 372)
-            End With
+            subList初期化(lvwList, "コード", 90, "仕入先名", 240, "カナ名", 200)
+            lvwList.SetBounds(8, 40, 544, 372)
             Me.Controls.AddRange(New Control() {mlblCond1, mtxtCond1, mtxtPath, lvwList})
         End Sub
 
@@ -73,30 +61,18 @@ Namespace frmSIIRE_Out
         End Sub
 
         Private Sub sub一覧表示()
-            Dim dt As DataTable = fncSQL_Read(gobjCommDB.mcnnMate, "SELECT cd, nm, kana FROM m_siire WHERE (@p0 = 0 OR kaisya = @p0) AND (nm LIKE @p1 OR kana LIKE @p1) ORDER BY kaisya, cd", mintInKaisya, "%" & mtxtCond1.Text & "%")
-            lvwList.Items.Clear()
-            For Each dr As DataRow In dt.Rows
-                lvwList.Items.Add(New ListViewItem(New String() {dr(0), dr(1), dr(2)}))
-            Next
-            If lvwList.Items.Count > 0 Then lvwList.Items(0).Selected = True : lvwList.Items(0).Focused = True
+            subList表示(lvwList, fncSQL_Read(gobjCommDB.mcnnMate, "SELECT cd, nm, kana FROM m_siire WHERE (@p0 = 0 OR kaisya = @p0) AND (nm LIKE @p1 OR kana LIKE @p1) ORDER BY kaisya, cd", mintInKaisya, "%" & mtxtCond1.Text & "%"))
         End Sub
 
-        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-            MyBase.OnKeyDown(e)
-            Select Case e.KeyCode
-                Case Keys.Escape
-                    Me.Close()
-                Case Keys.Return
-                    e.SuppressKeyPress = True
-                    If mintInMode = 1 Then
-                        subCSV出力()
-                    ElseIf lvwList.Focused Then
-                        sub選択()
-                    Else
-                        sub一覧表示()
-                        lvwList.Select()
-                    End If
-            End Select
+        Protected Overrides Sub sub確定()
+            If mintInMode = 1 Then
+                subCSV出力()
+            ElseIf lvwList.Focused Then
+                sub選択()
+            Else
+                sub一覧表示()
+                lvwList.Select()
+            End If
         End Sub
 
         Private Sub lvwList_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lvwList.DoubleClick
