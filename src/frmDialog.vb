@@ -3,7 +3,7 @@ Option Explicit On
 
 '************************************************************
 '機能：入力ダイアログ共通（検索・出力・郵便番号登録・パスワード）
-'   Esc で閉じる、Enter で sub確定 を呼ぶ。一覧（コード・名称…）の作成と表示。
+'   Esc で閉じる、Enter で sub確定 を呼ぶ。閉じる時は呼び出し元のコントロールへフォーカスを戻す。一覧（コード・名称…）の作成と表示。
 '************************************************************
 Public Class frmDialog
     Inherits System.Windows.Forms.Form
@@ -13,6 +13,20 @@ Public Class frmDialog
         Me.KeyPreview = True
         Me.MinimizeBox = False
         Me.MaximizeBox = False
+    End Sub
+
+    Private mconCaller As Control
+
+    '表示時に呼び出し元の画面のコントロールを覚え、隠れる時（ShowDialog が戻る前）にフォーカスを戻す
+    Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
+        If Me.Visible Then
+            mconCaller = If(Form.ActiveForm Is Nothing OrElse Form.ActiveForm Is Me, Nothing, Form.ActiveForm.ActiveControl)
+        ElseIf mconCaller IsNot Nothing Then
+            mconCaller.FindForm().Activate()
+            mconCaller.Focus()
+            mconCaller = Nothing
+        End If
+        MyBase.OnVisibleChanged(e)
     End Sub
 
     'Enter の処理

@@ -45,7 +45,6 @@ Public Class DialogJobTest
         Ui.Answer(Ui.Pick("200"))
         Ui.Key(f, Keys.Home)
         Assert.Equal("200", Ui.Ctl(f, "txtCYOUAICD").Text)
-        Ui.Enter(f, "txtCYOUAICD", "200")  ' Xvfb には窓の管理が無く、検索画面の後に入力へ戻らないため
         Assert.Equal("有限会社 青森青果", Ui.Ctl(f, "lblCYOUAINM").Text)
         Ui.Ctl(f, "txtCYOUAICD").Text = ""
         Ui.Enter(f, "txtCYOUAICD", "999")
@@ -131,7 +130,6 @@ Public Class DialogJobTest
                   End Sub)
         Ui.Key(f, Keys.F11)
         Assert.Equal("200", Ui.Ctl(f, "txtCD").Text)
-        Ui.Enter(f, "txtCD", "200")  ' Xvfb には窓の管理が無く、検索画面の後に入力へ戻らないため
         Assert.Equal("有限会社 青森青果", Ui.Ctl(f, "txtNM").Text)
         f.Close()
     End Sub

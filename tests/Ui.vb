@@ -65,9 +65,9 @@ Friend Module Ui
     End Function
 
     ''' <summary>コントロールの保護メソッド（OnKeyDown など）を呼ぶ。</summary>
-    Friend Sub Raise(ByVal c As Control, ByVal strMethod As String, ByVal e As EventArgs)
+    Friend Sub Raise(ByVal c As Control, ByVal strMethod As String, ByVal e As EventArgs, Optional ByVal blnPump As Boolean = True)
         c.GetType().GetMethod(strMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-        Pump(50)
+        If blnPump Then Pump(50)
     End Sub
 
     Friend Sub Key(ByVal c As Control, ByVal k As Keys)
@@ -126,26 +126,27 @@ Friend Module Ui
                End Sub
     End Function
 
-    ''' <summary>一覧画面でコードの行をダブルクリックする。</summary>
+    ''' <summary>一覧画面でコードの行をダブルクリックする（キーで選んだ時のように、その後の処理を待たずに戻る）。</summary>
     Friend Function Pick(ByVal strCode As String) As Action(Of Form)
         Return Sub(d)
                    Dim lvw As ListView = d.Controls.OfType(Of ListView)().First()
                    lvw.Items.Cast(Of ListViewItem)().First(Function(it) it.Text = strCode).Selected = True
-                   Raise(lvw, "OnDoubleClick", EventArgs.Empty)
+                   Raise(lvw, "OnDoubleClick", EventArgs.Empty, False)
                End Sub
     End Function
 
     Friend ReadOnly Cancel As Action(Of Form) = Sub(d) Raise(d, "OnKeyDown", New KeyEventArgs(Keys.Escape))
 
-    Private ReadOnly mHandling As New HashSet(Of Form)
+    ''' <summary>答えている画面と、閉じ終わるのを待つ期限（窓の管理があると、閉じた画面がしばらく見えている）。</summary>
+    Private ReadOnly mHandling As New Dictionary(Of Form, Date)
 
     ''' <summary>いちばん上の、まだ答えていないモーダル画面に答える（答えの中で開く画面にも次の刻みで答える）。</summary>
     Private Sub mTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mTimer.Tick
         For intF As Integer = Application.OpenForms.Count - 1 To 0 Step -1
             Dim fm As Form = Application.OpenForms(intF)
             If fm.Modal AndAlso fm.Visible Then
-                If mHandling.Contains(fm) Then Exit For
-                mHandling.Add(fm)
+                If mHandling.ContainsKey(fm) AndAlso Now < mHandling(fm) Then Exit For
+                mHandling(fm) = Date.MaxValue
                 Dim fld As FieldInfo = fm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Seen.Add(If(fld Is Nothing, fm.Text, CStr(fld.GetValue(fm))))
                 Dim reply As Action(Of Form) = If(mReplies.Count > 0, mReplies.Dequeue(), Sub(d) d.Close())
@@ -157,7 +158,7 @@ Friend Module Ui
                                        Seen.Add("ERROR " & ex.Message)
                                        fm.Close()
                                    End Try
-                                   mHandling.Remove(fm)
+                                   mHandling(fm) = Now.AddSeconds(1)
                                End Sub)
                 Exit For
             End If
