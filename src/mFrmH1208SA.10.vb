@@ -336,7 +336,7 @@ Partial Public Class mFrmH1208SA
 			'新規
 			Case 1
 				Me.BackColor = gcolB新規
-				lbl処理区分.ForeColor = gcolF変更
+				lbl処理区分.ForeColor = gcolF新規
 				lbl処理区分.Text = gstr新規処理
 			'変更
 			Case 2

@@ -307,7 +307,7 @@ Partial Public Class mFrmH1208SA
         Me.txtSI11.NnsErrValue = False
         Me.txtSI11.NnsExitCheck = True
         Me.txtSI11.NnsFormat = ""
-        Me.txtSI11.NnsMaxByte = 15
+        Me.txtSI11.NnsMaxByte = 50
         Me.txtSI11.NnsMaxValue = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.txtSI11.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtSI11.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NORMAL

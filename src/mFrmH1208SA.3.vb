@@ -225,6 +225,7 @@ Partial Public Class mFrmH1208SA
         e.Graphics.FillRectangle(bBrush, e.Bounds)
 
         e.Graphics.DrawString(tName, e.Font, fBrush, r, f)
+        f.Dispose()
 
     End Sub
 

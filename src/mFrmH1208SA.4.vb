@@ -670,6 +670,7 @@ Partial Public Class mFrmH1208SA
             Dim [single] As New FrmH1208SA_設定
             ' Modal dialog. The panel is redrawn after it closes.
             [single].ShowDialog()
+            [single].Dispose()
             [single] = Nothing
             CntFP.cntsubFP_Disp(1)
         ElseIf e = F郵便 Then
@@ -713,6 +714,7 @@ Partial Public Class mFrmH1208SA
             ' The With block keeps its own reference to the dialog, so this line still reaches the
             ' same object after the variable was set to Nothing just above.
             .mintInMode = 0
+            .Dispose()
         End With
 
     End Sub

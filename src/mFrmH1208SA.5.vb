@@ -75,6 +75,7 @@ Partial Public Class mFrmH1208SA
                     'エンター代わり
                     SelectNextControl(Me.ActiveControl, True, True, True, True)
                 End If
+                .Dispose()
 
             End With
 

@@ -23,10 +23,13 @@ Public Class SupplierJobTest
 
     <Fact>
     Public Sub Register_Show_Change_Delete()
-        Dim f = Ui.Open()
+        ' 標準生産地の既定値を 2 にした画面定義で開く（販売部門は 0 のまま）
+        Dim f = Ui.Open(Function(strDef) strDef.Replace(",1356,0,", ",1356,2,"))
         Ui.Key(f, Keys.F6)
         Ui.Enter(f, "txtCD", "300")
         Assert.Equal("6", Ui.Ctl(f, "txtSI56").Text)  ' 新規の既定値（画面定義）
+        Assert.Equal("2", Ui.Ctl(f, "txtSANCHICD").Text)
+        Assert.Equal("0", Ui.Ctl(f, "txtUbumonCD").Text)
         For i As Integer = 0 To mstrValues.GetUpperBound(0)
             Ui.Ctl(f, mstrValues(i, 0)).Text = mstrValues(i, 1)
         Next

@@ -38,8 +38,14 @@ Friend Module Ui
         End Using
     End Function
 
-    Friend Function Open() As mFrmH1208SA
+    ''' <param name="fncDef">画面定義（Shift_JIS）の書き換え（無ければそのまま）</param>
+    Friend Function Open(Optional ByVal fncDef As Func(Of String, String) = Nothing) As mFrmH1208SA
         CopyIni()
+        If fncDef IsNot Nothing Then
+            Dim strDef As String = IO.Path.Combine(Application.StartupPath, "INI", "H1208SA_仕入先ﾏｽﾀﾒﾝﾃ.xml")
+            Dim enc As Text.Encoding = Text.Encoding.GetEncoding("Shift_JIS")
+            IO.File.WriteAllText(strDef, fncDef(IO.File.ReadAllText(strDef, enc)), enc)
+        End If
         NnsTextBox.NnsTextBox.NnsErrValueSh = False
         Seen.Clear()
         mReplies.Clear()
