@@ -11,7 +11,6 @@ Friend Module Ui
     ''' <summary>開いたモーダル画面（メッセージボックスは本文）を開いた順に記録する。</summary>
     Friend ReadOnly Seen As New List(Of String)
 
-    ''' <summary>共通オブジェクトを作り直し、メイン画面を表示する（サインインまで済む）。</summary>
     ''' <summary>プログラムのフォルダ（テストではテストホストのフォルダ）へ設定と画面定義を置く。</summary>
     Friend Sub CopyIni()
         Dim strTo As String = IO.Path.Combine(Application.StartupPath, "INI")
@@ -38,6 +37,7 @@ Friend Module Ui
         End Using
     End Function
 
+    ''' <summary>共通オブジェクトを作り直し、メイン画面を表示する（サインインまで済む）。</summary>
     ''' <param name="fncDef">画面定義（Shift_JIS）の書き換え（無ければそのまま）</param>
     Friend Function Open(Optional ByVal fncDef As Func(Of String, String) = Nothing) As mFrmH1208SA
         CopyIni()
