@@ -1,5 +1,3 @@
-Imports cntFkeyPanel86
-Imports cntHaedPanel86
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmH1208SA_設定
     Inherits System.Windows.Forms.Form

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports cntFkeyPanel86
-Imports cntHaedPanel86
 
 ''' <summary>
 ''' Settings screen. When shown, it asks for the supervisor password and closes itself if the entry

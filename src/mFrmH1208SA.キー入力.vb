@@ -1,12 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports cntFkeyPanel
-Imports cntFkeyPanel86
-Imports NnsTextBox
-Imports cntHaedPanel
-Imports cntHaedPanel86
-Imports Oracle.DataAccess.Client
-Imports H1060MT
 
 Partial Public Class mFrmH1208SA
     Inherits System.Windows.Forms.Form

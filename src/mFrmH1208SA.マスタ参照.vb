@@ -3,9 +3,6 @@ Imports System
 Imports System.IO
 Imports System.Text
 Imports System.Xml.Serialization
-Imports WelvolorTextBox.WelvolorTextBox
-Imports cntHaedPanel.cntHeadPanel
-Imports Oracle.DataAccess.Client
 
 
 '************************************************************

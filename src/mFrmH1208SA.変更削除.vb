@@ -1,9 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports cntFkeyPanel86
-Imports cntHaedPanel86
-Imports Oracle.DataAccess.Client
 
 Partial Public Class mFrmH1208SA
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports NnsTextBox
 
 Partial Public Class mFrmH1208SA
     Inherits System.Windows.Forms.Form

@@ -1,16 +1,6 @@
 Imports Microsoft.VisualBasic
 Imports System.Data.OleDb
-Imports NnsTextBox.NnsTextBox
-Imports cntHaedPanel86.cntHaedPanel86
-Imports cntFkeyPanel86.cntFkeyPanel86
-Imports clsTANTO
-Imports clsSIIRE
-Imports clsZIPMF
-Imports frmMASTER_GET
 Imports System.Windows.Forms
-Imports H1060MT.H1060MT
-Imports clsBUMON
-Imports clsSNAME
 
 Partial Public Class mFrmH1208SA
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,3 @@
-Imports cntFkeyPanel86
-Imports cls共通処理
 
 Partial Public Class mFrmH1208SA
     Inherits System.Windows.Forms.Form
