@@ -780,7 +780,7 @@ Partial Public Class mFrmH1208SA
         Me.txtSI73.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtSI73.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtSI73.Location = New System.Drawing.Point(606, 205)
-        Me.txtSI73.MaxLength = F担当
+        Me.txtSI73.MaxLength = 13
         Me.txtSI73.Name = "txtSI73"
         Me.txtSI73.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全て
         Me.txtSI73.NnsDecimal = 0
@@ -788,7 +788,7 @@ Partial Public Class mFrmH1208SA
         Me.txtSI73.NnsErrValue = False
         Me.txtSI73.NnsExitCheck = True
         Me.txtSI73.NnsFormat = ""
-        Me.txtSI73.NnsMaxByte = F担当
+        Me.txtSI73.NnsMaxByte = 13
         Me.txtSI73.NnsMaxValue = CType(9999999999999, Decimal)
         Me.txtSI73.NnsMinValue = CType(0, Decimal)
         Me.txtSI73.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角

@@ -138,7 +138,7 @@ Partial Class mFrmH1208SA
         '
         Me.lblSI37.BackColor = System.Drawing.Color.Transparent
         Me.lblSI37.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblSI37.Location = New System.Drawing.Point(F実行, 99)
+        Me.lblSI37.Location = New System.Drawing.Point(12, 99)
         Me.lblSI37.Name = "lblSI37"
         Me.lblSI37.Size = New System.Drawing.Size(152, 22)
         Me.lblSI37.TabIndex = 258

@@ -35,7 +35,7 @@ Partial Public Class mFrmH1208SA
         Me.txtSI32.NnsErrValue = False
         Me.txtSI32.NnsExitCheck = True
         Me.txtSI32.NnsFormat = ""
-        Me.txtSI32.NnsMaxByte = F郵便
+        Me.txtSI32.NnsMaxByte = 20
         Me.txtSI32.NnsMaxValue = New Decimal(New Integer() {999999, 0, 0, 0})
         Me.txtSI32.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtSI32.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NORMAL
@@ -496,7 +496,7 @@ Partial Public Class mFrmH1208SA
         Me.txtSI5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtSI5.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtSI5.Location = New System.Drawing.Point(162, 55)
-        Me.txtSI5.MaxLength = F郵便
+        Me.txtSI5.MaxLength = 20
         Me.txtSI5.Name = "txtSI5"
         Me.txtSI5.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.ALL
         Me.txtSI5.NnsDecimal = 0
@@ -504,7 +504,7 @@ Partial Public Class mFrmH1208SA
         Me.txtSI5.NnsErrValue = False
         Me.txtSI5.NnsExitCheck = True
         Me.txtSI5.NnsFormat = ""
-        Me.txtSI5.NnsMaxByte = F郵便
+        Me.txtSI5.NnsMaxByte = 20
         Me.txtSI5.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txtSI5.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtSI5.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NORMAL
@@ -572,7 +572,7 @@ Partial Public Class mFrmH1208SA
         Me.txtNM.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtNM.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtNM.Location = New System.Drawing.Point(162, 5)
-        Me.txtNM.MaxLength = F郵便
+        Me.txtNM.MaxLength = 20
         Me.txtNM.Name = "txtNM"
         Me.txtNM.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.ALL
         Me.txtNM.NnsDecimal = 0
@@ -580,7 +580,7 @@ Partial Public Class mFrmH1208SA
         Me.txtNM.NnsErrValue = False
         Me.txtNM.NnsExitCheck = True
         Me.txtNM.NnsFormat = ""
-        Me.txtNM.NnsMaxByte = F郵便
+        Me.txtNM.NnsMaxByte = 20
         Me.txtNM.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txtNM.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtNM.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NORMAL

@@ -236,7 +236,7 @@ Partial Public Class mFrmH1208SA
         Me.lbl2SI14.BackColor = System.Drawing.Color.Transparent
         Me.lbl2SI14.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl2SI14.ForeColor = System.Drawing.Color.Gray
-        Me.lbl2SI14.Location = New System.Drawing.Point(648, F検索)
+        Me.lbl2SI14.Location = New System.Drawing.Point(648, 11)
         Me.lbl2SI14.Name = "lbl2SI14"
         Me.lbl2SI14.Size = New System.Drawing.Size(46, 22)
         Me.lbl2SI14.TabIndex = 191
@@ -438,7 +438,7 @@ Partial Public Class mFrmH1208SA
         Me.txtSI21.NnsExitCheck = True
         Me.txtSI21.NnsFormat = ""
         Me.txtSI21.NnsMaxByte = 2
-        Me.txtSI21.NnsMaxValue = New Decimal(New Integer() {F実行, 0, 0, 0})
+        Me.txtSI21.NnsMaxValue = New Decimal(New Integer() {12, 0, 0, 0})
         Me.txtSI21.NnsMinValue = New Decimal(New Integer() {1, 0, 0, -2147483648})
         Me.txtSI21.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.INPUT_ONLY
         Me.txtSI21.NnsMsg = "入力は 1-12"
@@ -627,7 +627,7 @@ Partial Public Class mFrmH1208SA
         Me.txtKANA.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKANA.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtKANA.Location = New System.Drawing.Point(162, 30)
-        Me.txtKANA.MaxLength = F郵便
+        Me.txtKANA.MaxLength = 20
         Me.txtKANA.Name = "txtKANA"
         Me.txtKANA.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMBER_ONLY
         Me.txtKANA.NnsDecimal = 0
@@ -635,7 +635,7 @@ Partial Public Class mFrmH1208SA
         Me.txtKANA.NnsErrValue = False
         Me.txtKANA.NnsExitCheck = True
         Me.txtKANA.NnsFormat = ""
-        Me.txtKANA.NnsMaxByte = F郵便
+        Me.txtKANA.NnsMaxByte = 20
         Me.txtKANA.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txtKANA.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtKANA.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.INPUT_OKAY
@@ -778,7 +778,7 @@ Partial Public Class mFrmH1208SA
         Me.txtSI25.NnsErrValue = False
         Me.txtSI25.NnsExitCheck = True
         Me.txtSI25.NnsFormat = ""
-        Me.txtSI25.NnsMaxByte = F郵便
+        Me.txtSI25.NnsMaxByte = 20
         Me.txtSI25.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txtSI25.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtSI25.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.KATAKANA

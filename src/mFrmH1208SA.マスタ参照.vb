@@ -114,11 +114,11 @@ Partial Public Class mFrmH1208SA
 
                 End If
 
-                ' 1356 is not searched as is. It is mapped to master F担当 (13), word category 56,
+                ' 1356 is not searched as is. It is mapped to master 13 (words), category 56,
                 ' the same category SubSanchi_NM_Get checks. The Select Case below still tests
                 ' intMaster, so the result is handled as 1356.
                 If intMaster = 1356 Then
-                    .mintInMaster = F担当      '担当者にワード
+                    .mintInMaster = 13      '担当者にワード
                     .mintInMasterSub = 56   'ワードの区分けコード
                     .mblnInCond1_Flag = False
                     .mstrInCond1_Name = ""
@@ -442,13 +442,13 @@ Partial Public Class mFrmH1208SA
                 Else
                     Me.txtKANA.Text = ""
                 End If
-            Case 31  '住所
+            Case 31  '口座名義人氏名
 
                 If strFurigana <> "" Then
                     Me.txtSI32.Text &= strFurigana
                     struni = Me.txtSI32.Text
-                    ' The address reading is limited to F郵便's value, 20 bytes.
-                    Me.txtSI32.Text = sub文字修正(struni, F郵便)
+                    ' The reading is limited to 20 bytes.
+                    Me.txtSI32.Text = sub文字修正(struni, 20)
                 Else
                     Me.txtSI32.Text = ""
 

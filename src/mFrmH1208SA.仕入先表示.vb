@@ -144,8 +144,7 @@ Partial Public Class mFrmH1208SA
             txtSI39.Text = Format(CInt(mudt項目Data(39).mstrNewSet), "0")
             txtSI40.Text = Format(CInt(mudt項目Data(40).mstrNewSet), "0")
             txtSI41.Text = Format(CInt(mudt項目Data(41).mstrNewSet), "0")
-            ' Items 13, 17 and 20 are indexed through F担当, F設定 and F郵便, not literal numbers.
-            txtSI13.Text = Format(CInt(mudt項目Data(F担当).mstrNewSet), "0")
+            txtSI13.Text = Format(CInt(mudt項目Data(13).mstrNewSet), "0")
 
             txtSI37.Text = Format(CInt(mudt項目Data(37).mstrNewSet), "0")
             txtSI38.Text = Format(CInt(mudt項目Data(38).mstrNewSet), "0")
@@ -153,10 +152,10 @@ Partial Public Class mFrmH1208SA
 
             txtSI15.Text = Format(CInt(mudt項目Data(15).mstrNewSet), "0")
             txtSI16.Text = Format(CInt(mudt項目Data(16).mstrNewSet), "0")
-            txtSI17.Text = Format(CInt(mudt項目Data(F設定).mstrNewSet), "0")
+            txtSI17.Text = Format(CInt(mudt項目Data(17).mstrNewSet), "0")
             txtSI18.Text = Format(CInt(mudt項目Data(18).mstrNewSet), "0")
             txtSI19.Text = Format(CInt(mudt項目Data(19).mstrNewSet), "0")
-            txtSI20.Text = Format(CInt(mudt項目Data(F郵便).mstrNewSet), "0")
+            txtSI20.Text = Format(CInt(mudt項目Data(20).mstrNewSet), "0")
 
             txtSI42.Text = Format(CInt(mudt項目Data(42).mstrNewSet), "0")
             txtSI43.Text = Format(CInt(mudt項目Data(43).mstrNewSet), "0")

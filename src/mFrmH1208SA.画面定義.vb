@@ -49,15 +49,13 @@ Partial Public Class mFrmH1208SA
         sub各項目定義変換処理(strData, 10)
 
         strData = Split(mXml画面定義.Xml仕入11, ",")
-        ' Slots 11, 12, 13, 17 and 20 are addressed through the F constants. Their definitions
-        ' therefore follow those constants and not the literal numbers.
-        sub各項目定義変換処理(strData, F検索)
+        sub各項目定義変換処理(strData, 11)
 
         strData = Split(mXml画面定義.Xml仕入12, ",")
-        sub各項目定義変換処理(strData, F実行)
+        sub各項目定義変換処理(strData, 12)
 
         strData = Split(mXml画面定義.Xml仕入13, ",")
-        sub各項目定義変換処理(strData, F担当)
+        sub各項目定義変換処理(strData, 13)
 
         strData = Split(mXml画面定義.Xml仕入14, ",")
         sub各項目定義変換処理(strData, 14)
@@ -69,7 +67,7 @@ Partial Public Class mFrmH1208SA
         sub各項目定義変換処理(strData, 16)
 
         strData = Split(mXml画面定義.Xml仕入17, ",")
-        sub各項目定義変換処理(strData, F設定)
+        sub各項目定義変換処理(strData, 17)
 
         strData = Split(mXml画面定義.Xml仕入18, ",")
         sub各項目定義変換処理(strData, 18)
@@ -78,7 +76,7 @@ Partial Public Class mFrmH1208SA
         sub各項目定義変換処理(strData, 19)
 
         strData = Split(mXml画面定義.Xml仕入20, ",")
-        sub各項目定義変換処理(strData, F郵便)
+        sub各項目定義変換処理(strData, 20)
 
         strData = Split(mXml画面定義.Xml仕入21, ",")
         sub各項目定義変換処理(strData, 21)
@@ -382,11 +380,9 @@ Partial Public Class mFrmH1208SA
             .mintIndex = CInt(strData(8))
             .mintTabStop = CInt(strData(9))
             .mintHome = CInt(strData(10))
-            ' Positions 11, 12 and 13 are read through F検索, F実行 and F担当, so a change to those
-            ' constants also shifts which values land here.
-            .mstrNewSet = strData(F検索)
-            .mstrMemo1 = strData(F実行)
-            .mstrMemo2 = strData(F担当)
+            .mstrNewSet = strData(11)
+            .mstrMemo1 = strData(12)
+            .mstrMemo2 = strData(13)
         End With
 
     End Sub

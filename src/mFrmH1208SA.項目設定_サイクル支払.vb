@@ -649,10 +649,8 @@ Partial Public Class mFrmH1208SA
             txtSI73.TabIndex = .mintIndex
             txtSI73.Tag = .mintTag
             txtSI73.TabStop = .mintTabStop
-            ' Both the length and the byte limit come from F担当 rather than a fixed number, so
-            ' changing F担当 changes what this field accepts.
-            txtSI73.MaxLength = F担当
-            txtSI73.NnsMaxByte = F担当
+            txtSI73.MaxLength = 13
+            txtSI73.NnsMaxByte = 13
             gudtItmNM(i) = .mstrName
             mudtItemNM(i) = .mstrMemo2
             With txtSI73

@@ -268,10 +268,8 @@ Partial Public Class mFrmH1208SA
 			.TabIndex = mudt項目Data(i).mintIndex
 			.Tag = mudt項目Data(i).mintTag
 			.TabStop = mudt項目Data(i).mintTabStop
-			' Length comes from F郵便, the postal field length, not from a literal. Changing F郵便
-			' changes this field too, for both MaxLength and NnsMaxByte.
-			.MaxLength = F郵便    'スーパークラスでも制御
-			.NnsMaxByte = F郵便    '
+			.MaxLength = 20    'スーパークラスでも制御
+			.NnsMaxByte = 20    '
 			' Half-width katakana input, unlike the hiragana used for the account holder name in
 			' txtSI31.
 			.ImeMode = System.Windows.Forms.ImeMode.KatakanaHalf  '半角カナ
@@ -281,7 +279,7 @@ Partial Public Class mFrmH1208SA
 
 		End With
 
-	End Sub  '口座名義人氏名ｶﾅ gudt（郵便フィールド長とおなじにする）
+	End Sub  '口座名義人氏名ｶﾅ
 
 	Private Sub sub手数料3万以上(ByVal i As Integer)
 		With mudt項目Data(i)
