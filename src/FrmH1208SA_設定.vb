@@ -56,12 +56,12 @@ Public Class FrmH1208SA_設定
         CntFP.mcntFPcolBColor(F実行) = Color.WhiteSmoke
         CntFP.mcntFPcolFColor(F実行) = Color.DarkGreen
 
-        Dim LegIX As Integer
+        Dim intKey As Integer
         ' Captures each key's enabled state after the setup above, so the order of these steps
         ' matters.
-        For LegIX = 1 To 24
-            Fkey(LegIX) = CntFP.mcntFPintF_FUNC(LegIX)
-        Next LegIX
+        For intKey = 1 To 24
+            Fkey(intKey) = CntFP.mcntFPintF_FUNC(intKey)
+        Next intKey
 
         'Ｆキーの再表示
         CntFP.cntsubFP_Disp(1)

@@ -73,8 +73,8 @@ Public Module ModH1208SA_Main
     Public Const cnst_Row_支払予定6 As Integer = 63
     Public Const cnst_Row_値引期間_S As Integer = 64
     Public Const cnst_Row_値引期間_E As Integer = 65
-    Public Const cnst_Row_为替端数66 As Integer = 66
-    Public Const cnst_Row_为替少数67 As Integer = 67
+    Public Const cnst_Row_為替端数66 As Integer = 66
+    Public Const cnst_Row_為替少数67 As Integer = 67
     Public Const cnst_Row_組合員73 As Integer = 73
     Public Const cnst_Row_生産者74 As Integer = 74
     Public Const cnst_Row_農協S75 As Integer = 75
@@ -83,7 +83,7 @@ Public Module ModH1208SA_Main
     Public Const cnst_Row_手数料率78 As Integer = 78
     Public Const cnst_Row_部会費79 As Integer = 79
     Public Const cnst_Row_ラベル８０ As Integer = 80
-    Public Const cnst_Row_標準生産国 As Integer = 81
+    Public Const cnst_Row_標準生産地 As Integer = 81
     Public Const cnst_Row_販売部門 As Integer = 82
 
     Public gudtItmNM(mintMax_項目) As String
@@ -116,7 +116,7 @@ Public Module ModH1208SA_Main
     Public gintIni端末 As Integer
     Public gstrIni端末名称 As String
     Public glngIni担当者 As Long
-    Public gintInt複数起動 As Integer
+    Public gintIni複数起動 As Integer
     Public gstrIniオラクル As String
     Public gstrIniCSV_READ_PATH As String
     Public gstrIniCSV_READ_PATHLast As String

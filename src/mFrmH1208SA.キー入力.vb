@@ -356,11 +356,11 @@ Partial Public Class mFrmH1208SA
         Loop
 
         'その他名称取得SQL
-        Dim sclsSIMAINT As New clsSNAME.mclsSNAME
+        Dim sclsSNAME As New clsSNAME.mclsSNAME
         '-- （２）本部指定品揃コード
-        sclsSIMAINT.mcnnMate = gobjCommDB.mcnnMate
-        sclsSIMAINT.mobjcommDB = gobjCommDB
-        With sclsSIMAINT.mudtSNAME(0)
+        sclsSNAME.mcnnMate = gobjCommDB.mcnnMate
+        sclsSNAME.mobjcommDB = gobjCommDB
+        With sclsSNAME.mudtSNAME(0)
             .mintKAISYA = gintIni会社
             .mintMAIN = 999
             .mlngSUB = 271          '本部指定品揃コード
@@ -368,7 +368,7 @@ Partial Public Class mFrmH1208SA
         ' VB's And evaluates both sides, so mdecVALUE2 is converted with CInt even when
         ' fncその他名_get returns False. The extra label is shown only when the lookup succeeds and
         ' the value is 1.
-        If sclsSIMAINT.fncその他名_get = True And CInt(sclsSIMAINT.mudtSNAME(0).mdecVALUE2) = 1 Then
+        If sclsSNAME.fncその他名_get = True And CInt(sclsSNAME.mudtSNAME(0).mdecVALUE2) = 1 Then
             lbl2SI36_石丸.Left = lbl2SI36.Left
             ' Placed 15 pixels below lbl2SI36.
             lbl2SI36_石丸.Top = lbl2SI36.Top + 15
@@ -563,7 +563,7 @@ Partial Public Class mFrmH1208SA
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub Frm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim int As Integer
+        Dim intTag As Integer
         If e.KeyCode = Keys.ShiftKey Then
             ' The second panel page is shown only while Shift is held; KeyUp switches back to page
             ' 1.
@@ -573,11 +573,11 @@ Partial Public Class mFrmH1208SA
             CntFP.cntFkey_Down_Chk(e.KeyCode - (Keys.F1 - 1))
         ElseIf e.KeyCode = Keys.Home Then   'Home キー
             '------------------------------------------------------------------------------------------
-            int = Me.ActiveControl.Tag
+            intTag = Me.ActiveControl.Tag
             ' Only items with a positive mintHome open a lookup. The active control's Tag must
             ' convert to an item index.
-            If mudt項目Data(int).mintHome > 0 Then
-                subHome_Key_Down(int)
+            If mudt項目Data(intTag).mintHome > 0 Then
+                subHome_Key_Down(intTag)
             End If
         ElseIf e.KeyCode = Keys.Up Then     '↑ キー
             If Me.ActiveControl.Name = "txtCD" Then
@@ -660,11 +660,11 @@ Partial Public Class mFrmH1208SA
             ' Item 0 is the staff lookup. The cancel flag is set before it opens.
             subHome_Key_Down(0)
         ElseIf e = F設定 Then
-            Dim [single] As New FrmH1208SA_設定
+            Dim frm設定 As New FrmH1208SA_設定
             ' Modal dialog. The panel is redrawn after it closes.
-            [single].ShowDialog()
-            [single].Dispose()
-            [single] = Nothing
+            frm設定.ShowDialog()
+            frm設定.Dispose()
+            frm設定 = Nothing
             CntFP.cntsubFP_Disp(1)
         ElseIf e = F郵便 Then
             Sub郵便番号新規()
@@ -681,11 +681,11 @@ Partial Public Class mFrmH1208SA
     Private Sub subOUT()
 
 
-        Dim mclsフリー画面出力 As New frmSIIRE_Out.mFrmSIIRE_OUT
+        Dim frmフリー画面出力 As New frmSIIRE_Out.mFrmSIIRE_OUT
 
         Dim intI As Integer
         ' ユーザーリストファイル初期処理
-        With mclsフリー画面出力
+        With frmフリー画面出力
             .mintInMode = 1             ' モード(1:フリー画面リストの出力)
             .mintInMaster = 8           'マスター№
             .mintInKaisya = gintIni会社     '全社段組みとする場合は、引数に0を指定する
@@ -703,7 +703,7 @@ Partial Public Class mFrmH1208SA
 
             ' フリー画面を表示する
             .ShowDialog()
-            mclsフリー画面出力 = Nothing
+            frmフリー画面出力 = Nothing
             ' The With block keeps its own reference to the dialog, so this line still reaches the
             ' same object after the variable was set to Nothing just above.
             .mintInMode = 0

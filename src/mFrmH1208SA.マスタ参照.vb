@@ -421,7 +421,7 @@ Partial Public Class mFrmH1208SA
 
     End Sub
 
-    Private Sub Txt漢字_WelvolorFurigana(ByVal strFurigana As String) Handles txtNM.NnsFurigana, txtSI31.NnsFurigana
+    Private Sub Txt漢字_NnsFurigana(ByVal strFurigana As String) Handles txtNM.NnsFurigana, txtSI31.NnsFurigana
 
         Dim struni As String
         Dim intTag As Integer
@@ -438,7 +438,7 @@ Partial Public Class mFrmH1208SA
                     Me.txtKANA.Text &= strFurigana
                     struni = Me.txtKANA.Text
                     ' The kana reading is limited to 40 Shift_JIS bytes.
-                    Me.txtKANA.Text = sub文字修正(struni, 40)
+                    Me.txtKANA.Text = fnc文字修正(struni, 40)
                 Else
                     Me.txtKANA.Text = ""
                 End If
@@ -448,7 +448,7 @@ Partial Public Class mFrmH1208SA
                     Me.txtSI32.Text &= strFurigana
                     struni = Me.txtSI32.Text
                     ' The reading is limited to 20 bytes.
-                    Me.txtSI32.Text = sub文字修正(struni, 20)
+                    Me.txtSI32.Text = fnc文字修正(struni, 20)
                 Else
                     Me.txtSI32.Text = ""
 
@@ -458,7 +458,7 @@ Partial Public Class mFrmH1208SA
 
     End Sub
 
-    Private Function sub文字修正(ByVal strWord As String, ByVal intByte As Integer) As String
+    Private Function fnc文字修正(ByVal strWord As String, ByVal intByte As Integer) As String
 
         ' Each character takes at least one Shift_JIS byte, so keeping intByte characters is an
         ' upper bound. The loop then trims to the byte limit. Example: 25 kanji with limit 40 are

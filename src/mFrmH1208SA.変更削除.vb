@@ -238,24 +238,24 @@ Partial Public Class mFrmH1208SA
     ''' </summary>
     Private Sub Sub郵便番号新規()
 
-        Dim temp As H1060MT.frmH1060MT
-        temp = gobjFrm郵便
+        Dim frm郵便 As H1060MT.frmH1060MT
+        frm郵便 = gobjFrm郵便
 
-        temp.intMODE = 1 '新規
+        frm郵便.intMODE = 1 '新規
         ' The hyphen is removed, so "123-4567" becomes 1234567. Empty text or any other character
         ' makes CInt throw before the form opens.
-        temp.intZip_CD = CInt(Replace(txtSI6.Text, "-", ""))
-        temp.strZip_Name_1 = txtSI7.Text
-        temp.strZip_Name_2 = txtSI8.Text
+        frm郵便.intZip_CD = CInt(Replace(txtSI6.Text, "-", ""))
+        frm郵便.strZip_Name_1 = txtSI7.Text
+        frm郵便.strZip_Name_2 = txtSI8.Text
         ' ShowDialog blocks until the form closes, so the read-back below sees whatever the user
         ' left there.
-        temp.ShowDialog()
+        frm郵便.ShowDialog()
         ' Copied back on every close, whichever way the dialog was closed.
-        txtSI7.Text = temp.strZip_Name_1
-        txtSI8.Text = temp.strZip_Name_2
+        txtSI7.Text = frm郵便.strZip_Name_1
+        txtSI8.Text = frm郵便.strZip_Name_2
 
         ' Only the local reference is cleared; gobjFrm郵便 still refers to the same form.
-        temp = Nothing
+        frm郵便 = Nothing
 
     End Sub
 

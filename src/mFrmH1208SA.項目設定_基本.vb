@@ -241,9 +241,9 @@ Partial Public Class mFrmH1208SA
                         Case cnst_Row_値引期間_E
                             Call sub値引期間_E(i)
 
-                        Case cnst_Row_为替端数66
+                        Case cnst_Row_為替端数66
                             Call Sub為替端数66(i)
-                        Case cnst_Row_为替少数67
+                        Case cnst_Row_為替少数67
                             Call Sub為替少数67(i)
 
 
@@ -265,7 +265,7 @@ Partial Public Class mFrmH1208SA
                         Case cnst_Row_ラベル８０
                             Call Subラベル80(i)
 
-                        Case cnst_Row_標準生産国
+                        Case cnst_Row_標準生産地
                             Call sub標準生産地(i)
                         Case cnst_Row_販売部門
                             Call sub販売部門(i)

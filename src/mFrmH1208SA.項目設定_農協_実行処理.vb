@@ -368,7 +368,7 @@ Partial Public Class mFrmH1208SA
 		Dim strMsg As String = ""
 		Dim ret As DialogResult
 
-		Dim mblnfnc処理 As Boolean
+		Dim blnfnc処理 As Boolean
 
 		'nullのテキストボックスに既定値設定
 		For intCnt = 3 To 56
@@ -418,10 +418,10 @@ Partial Public Class mFrmH1208SA
 					'既に 〜 は登録されています。(SIIRE)
 					MsgBox(mintSIIRE & gobjCommDB.mstrMsg_1 & vbNewLine & vbNewLine & gobjCommDB.mstrMsg_2, MsgBoxStyle.OkOnly, "警告")
 				End If
-				mblnfnc処理 = False
+				blnfnc処理 = False
 			Else
 			'書き込み処理へ
-				mblnfnc処理 = fnc新規登録処理()
+				blnfnc処理 = fnc新規登録処理()
 			End If
 		Else
 			' Change or delete of a supplier that does not exist is refused the same way.
@@ -429,19 +429,19 @@ Partial Public Class mFrmH1208SA
 				If gobjCommDB.FncGET_MSG(86, 42) Then
 					MsgBox(mintSIIRE & gobjCommDB.mstrMsg_1 & vbNewLine & vbNewLine & gobjCommDB.mstrMsg_2, MsgBoxStyle.OkOnly, "警告")
 				End If
-				mblnfnc処理 = False
+				blnfnc処理 = False
 			Else
 				If mint処理区分 = 2 Then
 					'更新
-					mblnfnc処理 = fnc変更処理()
+					blnfnc処理 = fnc変更処理()
 				Else
 					'削除
-					mblnfnc処理 = fnc削除処理()
+					blnfnc処理 = fnc削除処理()
 				End If
 			End If
 		End If
 
-		If mblnfnc処理 = True Then
+		If blnfnc処理 = True Then
 			If mint処理区分 = 1 Then
 				CntFP.mcntFPstrMsg = "仕入先番号 : " & mintSIIRE & " を新規登録しました。"
 			ElseIf mint処理区分 = 2 Then
