@@ -238,53 +238,53 @@ Partial Public Class mFrmH1208SA
             .mcntFPintF_FUNC(0) = True
 
             'F1
-            .mcntFPintF_FUNC(1) = True
-            .mcntFPstrL_NAME(1) = "F1"
-            .mcntFPstrB_NAME(1) = "終了"
-            .mcntFPcolBColor(1) = Color.LightCoral
-            .mcntFPcolFColor(1) = Color.Black
+            .mcntFPintF_FUNC(F終了) = True
+            .mcntFPstrL_NAME(F終了) = "F1"
+            .mcntFPstrB_NAME(F終了) = "終了"
+            .mcntFPcolBColor(F終了) = Color.LightCoral
+            .mcntFPcolFColor(F終了) = Color.Black
 
             'F3
-            .mcntFPintF_FUNC(3) = False
-            .mcntFPstrL_NAME(3) = "F3"
-            .mcntFPstrB_NAME(3) = "中止"
-            .mcntFPcolBColor(3) = Color.LightPink
-            .mcntFPcolFColor(3) = Color.Red
+            .mcntFPintF_FUNC(F中止) = False
+            .mcntFPstrL_NAME(F中止) = "F3"
+            .mcntFPstrB_NAME(F中止) = "中止"
+            .mcntFPcolBColor(F中止) = Color.LightPink
+            .mcntFPcolFColor(F中止) = Color.Red
 
             'F5
-            .mcntFPintF_FUNC(5) = True
-            .mcntFPstrL_NAME(5) = "F5"
-            .mcntFPstrB_NAME(5) = "フリー"
-            .mcntFPcolBColor(5) = gcolBフリー
-            .mcntFPcolFColor(5) = gcolFフリー
+            .mcntFPintF_FUNC(Fフリー) = True
+            .mcntFPstrL_NAME(Fフリー) = "F5"
+            .mcntFPstrB_NAME(Fフリー) = "フリー"
+            .mcntFPcolBColor(Fフリー) = gcolBフリー
+            .mcntFPcolFColor(Fフリー) = gcolFフリー
 
             'F6
-            .mcntFPintF_FUNC(6) = True
-            .mcntFPstrL_NAME(6) = "F6"
-            .mcntFPstrB_NAME(6) = "新規"
-            .mcntFPcolBColor(6) = gcolB新規
-            .mcntFPcolFColor(6) = gcolF新規
+            .mcntFPintF_FUNC(F新規) = True
+            .mcntFPstrL_NAME(F新規) = "F6"
+            .mcntFPstrB_NAME(F新規) = "新規"
+            .mcntFPcolBColor(F新規) = gcolB新規
+            .mcntFPcolFColor(F新規) = gcolF新規
 
             'F7
-            .mcntFPintF_FUNC(7) = True
-            .mcntFPstrL_NAME(7) = "F7"
-            .mcntFPstrB_NAME(7) = "変更"
-            .mcntFPcolBColor(7) = gcolB変更
-            .mcntFPcolFColor(7) = gcolF変更
+            .mcntFPintF_FUNC(F変更) = True
+            .mcntFPstrL_NAME(F変更) = "F7"
+            .mcntFPstrB_NAME(F変更) = "変更"
+            .mcntFPcolBColor(F変更) = gcolB変更
+            .mcntFPcolFColor(F変更) = gcolF変更
 
             'F8
-            .mcntFPintF_FUNC(8) = True
-            .mcntFPstrL_NAME(8) = "F8"
-            .mcntFPstrB_NAME(8) = "削除"
-            .mcntFPcolBColor(8) = gcolB削除
-            .mcntFPcolFColor(8) = gcolF削除
+            .mcntFPintF_FUNC(F削除) = True
+            .mcntFPstrL_NAME(F削除) = "F8"
+            .mcntFPstrB_NAME(F削除) = "削除"
+            .mcntFPcolBColor(F削除) = gcolB削除
+            .mcntFPcolFColor(F削除) = gcolF削除
 
             'F9
-            .mcntFPintF_FUNC(9) = True
-            .mcntFPstrL_NAME(9) = "F9"
-            .mcntFPstrB_NAME(9) = "出力"
-            .mcntFPcolBColor(9) = gcolB印字
-            .mcntFPcolFColor(9) = gcolF印字
+            .mcntFPintF_FUNC(F出力) = True
+            .mcntFPstrL_NAME(F出力) = "F9"
+            .mcntFPstrB_NAME(F出力) = "出力"
+            .mcntFPcolBColor(F出力) = gcolB印字
+            .mcntFPcolFColor(F出力) = gcolF印字
 
             'F11
             .mcntFPintF_FUNC(F検索) = False             '検索機能
@@ -295,7 +295,7 @@ Partial Public Class mFrmH1208SA
 
             'F12
             .mcntFPintF_FUNC(F実行) = False             '実行
-            .mcntFPstrL_NAME(F実行) = "F" & "12"
+            .mcntFPstrL_NAME(F実行) = "F12"
             .mcntFPstrB_NAME(F実行) = "実行"
             .mcntFPcolBColor(F実行) = Color.WhiteSmoke
             .mcntFPcolFColor(F実行) = Color.DarkGreen
@@ -316,7 +316,7 @@ Partial Public Class mFrmH1208SA
 
             'F20
             .mcntFPintF_FUNC(F郵便) = False
-            .mcntFPstrL_NAME(F郵便) = "F" & 7 + 1
+            .mcntFPstrL_NAME(F郵便) = "F8"
             .mcntFPstrB_NAME(F郵便) = "郵便登録"
             .mcntFPcolBColor(F郵便) = gcolB削除
             .mcntFPcolFColor(F郵便) = gcolF削除
@@ -333,7 +333,7 @@ Partial Public Class mFrmH1208SA
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         ' ***  初期処理
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-        mint処理区分 = 0            '処理区分:照会
+        mint処理区分 = フリー            '処理区分:照会
 
         'ユーザー別処理:■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■
         sub処理区分画面設定()     '処理区分
@@ -431,9 +431,9 @@ Partial Public Class mFrmH1208SA
             '-- マウスdown
             Select Case intI
 
-                Case 1, 3, F担当
+                Case F終了, F中止, F担当
 
-                    If intI = 3 Then
+                    If intI = F中止 Then
                         '-- 中止ボタン
                         mbln中止 = True
                     End If
@@ -613,32 +613,32 @@ Partial Public Class mFrmH1208SA
     ''' <remarks></remarks>
     Private Sub CntFP_cntFkey_Down(e As Integer) Handles CntFP.cntFkey_Down
 
-        If e = 1 Then
+        If e = F終了 Then
             '終了
             subResetErr()
             Me.Close()
-        ElseIf e = 3 Then
+        ElseIf e = F中止 Then
             '中止
             mbln中止 = True
             subResetErr()
             sub画面初期化()
-        ElseIf e = 5 Then
+        ElseIf e = Fフリー Then
             '照会：処理区分
-            mint処理区分 = 0
+            mint処理区分 = フリー
             sub処理区分画面設定()
-        ElseIf e = 6 Then
+        ElseIf e = F新規 Then
             '新規：処理区分
-            mint処理区分 = 1
+            mint処理区分 = 新規
             sub処理区分画面設定()
-        ElseIf e = 7 Then
+        ElseIf e = F変更 Then
             '変更：処理区分
-            mint処理区分 = 2
+            mint処理区分 = 変更
             sub処理区分画面設定()
-        ElseIf e = 8 Then
+        ElseIf e = F削除 Then
             '削除
-            mint処理区分 = 3
+            mint処理区分 = 削除
             sub処理区分画面設定()
-        ElseIf e = 9 Then
+        ElseIf e = F出力 Then
             '出力
             subOUT()
         ElseIf e = F検索 Then

@@ -124,9 +124,9 @@ Partial Public Class mFrmH1208SA
     ''' </summary>
     Private Sub sub判定_Noget(ByVal intSIIRE As Integer)
 
-        If mint処理区分 = 0 Or mint処理区分 = 1 Then
+        If mint処理区分 = フリー Or mint処理区分 = 新規 Then
             lbl2CD.Text = ""
-            mint処理区分 = 1
+            mint処理区分 = 新規
             Tab仕入.Enabled = True
 
             ' The defaults come from mudt項目Data(n).mstrNewSet, where n mostly matches the txtSI
@@ -208,15 +208,15 @@ Partial Public Class mFrmH1208SA
             ' The Fkey flags must be set before subFkey_Function applies them. Only key 3 and F実行
             ' stay enabled during entry.
             Call sub処理区分画面設定()
-            Fkey(3) = True
+            Fkey(F中止) = True
             Fkey(F実行) = True
 
-            Fkey(1) = False
-            Fkey(5) = False
-            Fkey(6) = False
-            Fkey(7) = False
-            Fkey(8) = False
-            Fkey(9) = False
+            Fkey(F終了) = False
+            Fkey(Fフリー) = False
+            Fkey(F新規) = False
+            Fkey(F変更) = False
+            Fkey(F削除) = False
+            Fkey(F出力) = False
             Fkey(F検索) = False
             Fkey(F担当) = False
             Fkey(F設定) = False

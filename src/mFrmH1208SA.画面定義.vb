@@ -440,7 +440,7 @@ Partial Public Class mFrmH1208SA
 
         ' Modes 0, 2 and 3 go on to show the supplier for editing. Any other mode rejects the code
         ' as already registered.
-        If Not (mint処理区分 = 0 Or mint処理区分 = 2 Or mint処理区分 = 3) Then
+        If Not (mint処理区分 = フリー Or mint処理区分 = 変更 Or mint処理区分 = 削除) Then
 
             ' The label keeps the rejected code visible while the text box is cleared for a new
             ' entry.
@@ -461,20 +461,20 @@ Partial Public Class mFrmH1208SA
         lbl2CD.Text = ""
         ' A supplier found from the initial mode switches to update. Mode 3 is left as it is. This
         ' happens before sub処理区分画面設定 runs.
-        If mint処理区分 = 0 Then
-            mint処理区分 = 2
+        If mint処理区分 = フリー Then
+            mint処理区分 = 変更
         End If
         sub処理区分画面設定()
         'Function表示
-        Fkey(3) = True
-        Fkey(7) = True
-        Fkey(8) = True
+        Fkey(F中止) = True
+        Fkey(F変更) = True
+        Fkey(F削除) = True
         Fkey(F実行) = True
 
-        Fkey(1) = False
-        Fkey(5) = False
-        Fkey(6) = False
-        Fkey(9) = False
+        Fkey(F終了) = False
+        Fkey(Fフリー) = False
+        Fkey(F新規) = False
+        Fkey(F出力) = False
         Fkey(F検索) = False
         Fkey(F担当) = False
         Fkey(F設定) = False

@@ -291,13 +291,13 @@ Partial Public Class mFrmH1208SA
 		lblUbumonNM.Text = ""
 
 		'共通データキー
-		Fkey(1) = True			'マスター参照
-		Fkey(3) = True			'前レコード
-		Fkey(5) = True			'次レコード
-		Fkey(6) = True			'先頭レコード
-		Fkey(7) = True			'最終レコード
-		Fkey(8) = True			'新規登録
-		Fkey(9) = True			'変更登録
+		Fkey(F終了) = True			'終了
+		Fkey(F中止) = True			'中止
+		Fkey(Fフリー) = True			'フリー
+		Fkey(F新規) = True			'新規
+		Fkey(F変更) = True			'変更
+		Fkey(F削除) = True			'削除
+		Fkey(F出力) = True			'出力
 
 		Fkey(F検索) = True			'検索
 		' Execute and postcode search always start disabled after a reset.
@@ -329,22 +329,22 @@ Partial Public Class mFrmH1208SA
 	Private Sub sub処理区分画面設定()
 		Select Case mint処理区分
 			'フリー
-			Case 0
+			Case フリー
 				Me.BackColor = gcolBフリー
 				lbl処理区分.ForeColor = gcolFフリー
 				lbl処理区分.Text = gstrフリー処理
 			'新規
-			Case 1
+			Case 新規
 				Me.BackColor = gcolB新規
 				lbl処理区分.ForeColor = gcolF新規
 				lbl処理区分.Text = gstr新規処理
 			'変更
-			Case 2
+			Case 変更
 				Me.BackColor = gcolB変更
 				lbl処理区分.ForeColor = gcolF変更
 				lbl処理区分.Text = gstr変更処理
 			'削除
-			Case 3
+			Case 削除
 				Me.BackColor = gcolB削除
 				lbl処理区分.ForeColor = gcolF削除
 				lbl処理区分.Text = gstr削除処理
@@ -388,11 +388,11 @@ Partial Public Class mFrmH1208SA
 
 		If gblnIni実行chk = False Then
 		Else
-			If mint処理区分 = 1 Then
+			If mint処理区分 = 新規 Then
 				If gobjCommDB.FncGET_MSG(11, 11) Then strMsg = gobjCommDB.mstrMsg_1
-			ElseIf mint処理区分 = 2 Then
+			ElseIf mint処理区分 = 変更 Then
 				If gobjCommDB.FncGET_MSG(12, 12) Then strMsg = gobjCommDB.mstrMsg_1
-			ElseIf mint処理区分 = 3 Then
+			ElseIf mint処理区分 = 削除 Then
 				If gobjCommDB.FncGET_MSG(13, 13) Then strMsg = gobjCommDB.mstrMsg_1
 			End If
 
@@ -410,7 +410,7 @@ Partial Public Class mFrmH1208SA
 		blnSIIRE_get = gobjSiire.fnc仕入先_get()
 
 		'存在チェック
-		If mint処理区分 = 1 Then
+		If mint処理区分 = 新規 Then
 			' A new supplier whose number already exists is refused with a warning, and nothing is
 			' written.
 			If blnSIIRE_get = True Then
@@ -431,7 +431,7 @@ Partial Public Class mFrmH1208SA
 				End If
 				blnfnc処理 = False
 			Else
-				If mint処理区分 = 2 Then
+				If mint処理区分 = 変更 Then
 					'更新
 					blnfnc処理 = fnc変更処理()
 				Else
@@ -442,11 +442,11 @@ Partial Public Class mFrmH1208SA
 		End If
 
 		If blnfnc処理 = True Then
-			If mint処理区分 = 1 Then
+			If mint処理区分 = 新規 Then
 				CntFP.mcntFPstrMsg = "仕入先番号 : " & mintSIIRE & " を新規登録しました。"
-			ElseIf mint処理区分 = 2 Then
+			ElseIf mint処理区分 = 変更 Then
 				CntFP.mcntFPstrMsg = "仕入先番号 : " & mintSIIRE & " を変更登録しました。"
-			ElseIf mint処理区分 = 3 Then
+			ElseIf mint処理区分 = 削除 Then
 				CntFP.mcntFPstrMsg = "仕入先番号 : " & mintSIIRE & " を削除しました。"
 			End If
 			CntFP.cntsubFP_Disp(5)
