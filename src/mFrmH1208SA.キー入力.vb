@@ -398,9 +398,7 @@ Partial Public Class mFrmH1208SA
         '       機能:     フォーカスを得た項目のメモを表示
         '------------------------------------------------------------------------------------------
 
-        Dim sctl As NnsTextBox.NnsTextBox
         Dim intTBTag As Integer
-        sctl = sender
         With CType(sender, NnsTextBox.NnsTextBox)
             intTBTag = .Tag
         End With
@@ -444,7 +442,6 @@ Partial Public Class mFrmH1208SA
     End Sub
     Private Sub subTextBox_Leave(sender As Object, e As System.EventArgs)
 
-        Dim sctl As Control
         Dim sNnsTxt As NnsTextBox.NnsTextBox
         Dim intTBTag As Integer
         Dim intTBIndex As Integer

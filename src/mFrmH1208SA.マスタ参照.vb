@@ -368,11 +368,8 @@ Partial Public Class mFrmH1208SA
         Dim Blnret As Boolean
         Dim blnHaraiFlag As Boolean = True
         Dim strZIPCD2 As String
-        Dim strZIP_else As String
 
         strZIPCD2 = txtSI6.Text.Replace("-", "")
-
-        strZIP_else = txtSI6.Text
 
         txtSI6.Text = strZIPCD2
 

@@ -19,12 +19,9 @@ Partial Public Class mFrmH1208SA
         ' Each routine in this region reads one item definition at index i and uses the same i to
         ' record the item name in gudtItmNM and the memo in mudtItemNM. So i must be valid for all
         ' three arrays.
-        Dim w_i As Integer
-
-        w_i = i
         ' The layout columns are shared by every routine here. mintPos1 holds the caption,
         ' mintPos2 the input box and mintPos3 a trailing label, all on the row mintLine.
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             ' A field is made visible only when its routine runs, so items with no definition stay
             ' as the designer left them.
             txtSI46.Visible = True
@@ -59,9 +56,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub発注サイクル6(ByVal i As Integer)
-        Dim w_i As Integer
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI47.Visible = True
             txtSI47.Top = .mintLine
             txtSI47.Left = .mintPos2
@@ -86,9 +81,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub発注サイクル7(ByVal i As Integer)
-        Dim w_i As Integer
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI48.Visible = True
             txtSI48.Top = .mintLine
             txtSI48.Left = .mintPos2
@@ -118,9 +111,7 @@ Partial Public Class mFrmH1208SA
     ''' shows the caption lblＮｻｲｸﾙ.
     ''' </summary>
     Private Sub sub納品サイクル1(ByVal i As Integer)
-        Dim w_i As Integer
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             lblSI49.Visible = True
             lblSI49.Text = .mstrName
             lblSI49.Top = .mintLine
@@ -156,10 +147,7 @@ Partial Public Class mFrmH1208SA
     ''' sub納品サイクル1, so moving one entry without the others separates fields from their labels.
     ''' </summary>
     Private Sub sub納品サイクル2(ByVal i As Integer)
-        Dim w_i As Integer
-
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI50.Visible = True
             txtSI50.Top = .mintLine
             txtSI50.Left = .mintPos2
@@ -182,10 +170,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub納品サイクル3(ByVal i As Integer)
-        Dim w_i As Integer
-
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI51.Visible = True
             txtSI51.Top = .mintLine
             txtSI51.Left = .mintPos2
@@ -208,10 +193,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub納品サイクル4(ByVal i As Integer)
-        Dim w_i As Integer
-
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI52.Visible = True
             txtSI52.Top = .mintLine
             txtSI52.Left = .mintPos2
@@ -234,10 +216,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub納品サイクル5(ByVal i As Integer)
-        Dim w_i As Integer
-
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI53.Visible = True
             txtSI53.Top = .mintLine
             txtSI53.Left = .mintPos2
@@ -260,10 +239,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub納品サイクル6(ByVal i As Integer)
-        Dim w_i As Integer
-
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI54.Visible = True
             txtSI54.Top = .mintLine
             txtSI54.Left = .mintPos2
@@ -285,10 +261,7 @@ Partial Public Class mFrmH1208SA
 
     End Sub
     Private Sub sub納品サイクル7(ByVal i As Integer)
-        Dim w_i As Integer
-
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI55.Visible = True
             txtSI55.Top = .mintLine
             txtSI55.Left = .mintPos2
@@ -373,10 +346,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub支払予定1(ByVal i As Integer)
-        Dim w_i As Integer
-
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             lblSI58.Visible = True
             lblSI58.Text = .mstrName
             lblSI58.Top = .mintLine
@@ -405,10 +375,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub支払予定2(ByVal i As Integer)
-        Dim w_i As Integer
-
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI59.Visible = True
             txtSI59.Top = .mintLine
             txtSI59.Left = .mintPos2
@@ -425,9 +392,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub支払予定3(ByVal i As Integer)
-        Dim w_i As Integer
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI60.Visible = True
             txtSI60.Top = .mintLine
             txtSI60.Left = .mintPos2
@@ -445,9 +410,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub支払予定4(ByVal i As Integer)
-        Dim w_i As Integer
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI61.Visible = True
             txtSI61.Top = .mintLine
             txtSI61.Left = .mintPos2
@@ -464,9 +427,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub sub支払予定5(ByVal i As Integer)
-        Dim w_i As Integer
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI62.Visible = True
             txtSI62.Top = .mintLine
             txtSI62.Left = .mintPos2
@@ -483,9 +444,7 @@ Partial Public Class mFrmH1208SA
         End With
     End Sub
     Private Sub sub支払予定6(ByVal i As Integer)
-        Dim w_i As Integer
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             txtSI63.Visible = True
             txtSI63.Top = .mintLine
             txtSI63.Left = .mintPos2
@@ -571,10 +530,7 @@ Partial Public Class mFrmH1208SA
     End Sub
     Private Sub Sub為替端数66(ByVal i As Integer)
 
-        Dim w_i As Integer
-
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             lblSI66.Visible = True
             lblSI66.Text = .mstrName
             lblSI66.Top = .mintLine
@@ -605,9 +561,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub Sub為替少数67(ByVal i As Integer)
-        Dim w_i As Integer
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             lblSI67.Visible = True
             lblSI67.Text = .mstrName
             lblSI67.Top = .mintLine
@@ -635,10 +589,7 @@ Partial Public Class mFrmH1208SA
     End Sub
 
     Private Sub Sub組合員73(ByVal i As Integer)
-        Dim w_i As Integer
-
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             lblSI73.Visible = True
             lblSI73.Text = .mstrName
             lblSI73.Top = .mintLine
@@ -670,9 +621,7 @@ Partial Public Class mFrmH1208SA
     ''' </summary>
     Private Sub Sub生産者74(ByVal i As Integer)
 
-        Dim w_i As Integer
-        w_i = i
-        With mudt項目Data(w_i)
+        With mudt項目Data(i)
             lblSI74.Visible = True
             lblSI74.Text = .mstrName
             lblSI74.Top = .mintLine
