@@ -448,7 +448,7 @@ Partial Public Class mFrmH1208SA
         Dim intNo As Integer
         mconCONTROL = Me.ActiveControl
         sNnsTxt = CType(sender, NnsTextBox.NnsTextBox)
-        With CType(sender, NnsTextBox.NnsTextBox)
+        With sNnsTxt
             intTBTag = .Tag
         End With
         ' The control array is indexed by the item number from mintTag, not by the Tag value read
@@ -465,7 +465,7 @@ Partial Public Class mFrmH1208SA
 
         ' Leaving the text box whose TabIndex equals gintLastNns moves focus to the F12 button.
         ' NnsNextFocus is off only for that jump and is switched back on right after.
-        intTBIndex = CType(sender, NnsTextBox.NnsTextBox).TabIndex
+        intTBIndex = sNnsTxt.TabIndex
         Select Case gintLastNns
             Case intTBIndex
                 cntTextBox(intNo).NnsNextFocus = False

@@ -237,7 +237,7 @@ Partial Public Class mFrmH1208SA
         Else
 
             ' Sets the error flag and clears the code so the user must enter it again.
-            lbl2CD.Text = CStr(intSIIRE) & " は未登録です。"
+            lbl2CD.Text = intSIIRE & " は未登録です。"
 
             MsgBox("仕入先は未登録です。", MsgBoxStyle.OkOnly, "注意")
             mblnERR_On = True

@@ -84,9 +84,6 @@ Partial Public Class mFrmH1208SA
         strData = Split(mXml画面定義.Xml仕入22, ",")
         sub各項目定義変換処理(strData, 22)
 
-        strData = Split(mXml画面定義.Xml仕入22, ",")
-        sub各項目定義変換処理(strData, 22)
-
         strData = Split(mXml画面定義.Xml仕入23, ",")
         sub各項目定義変換処理(strData, 23)
 
@@ -444,7 +441,7 @@ Partial Public Class mFrmH1208SA
 
             ' The label keeps the rejected code visible while the text box is cleared for a new
             ' entry.
-            lbl2CD.Text = CStr(intSIIRE) & " は登録済みです。"
+            lbl2CD.Text = intSIIRE & " は登録済みです。"
             MsgBox("すでに仕入先登録済みです。", MsgBoxStyle.OkOnly, "注意")
             mblnERR_On = True
             txtCD.Text = ""

@@ -12,7 +12,6 @@ Partial Public Class mFrmH1208SA
     '-----------------------------------------------------------------------------
     Private Sub subTextProp()
 
-        Me.lblCD.Visible = True
         ' The supplier code row is laid out and enabled with no level check, so it is always on
         ' screen. The loop below starts at the supplier name row and never touches it.
         With mudt項目Data(cnst_Row_仕入先ｺｰﾄﾞ)
@@ -182,7 +181,7 @@ Partial Public Class mFrmH1208SA
                         Case cnst_Row_発注明細書
                             Call sub発注明細書(i)
 
-                        Case cnst_Row_和暦区分   '將和暦区分
+                        Case cnst_Row_和暦区分   '和暦区分
                             Call sub和暦区分(i)
                         Case cnst_Row_自動発注
                             Call sub自動発注(i)
@@ -271,7 +270,7 @@ Partial Public Class mFrmH1208SA
                             Call sub販売部門(i)
 
                     End Select
-                    '2010/08/06追加 ﾗﾄｽNns
+                    '2010/08/06追加 ﾗｽﾄNns
                     If mudt項目Data(i).mintIndex > gintLastNns Then
                         ' This keeps the largest mintIndex among enabled items only. This routine
                         ' never lowers or resets gintLastNns, so a value left from an earlier call
@@ -747,9 +746,7 @@ Partial Public Class mFrmH1208SA
         With Me.txtSI16
             .Visible = True
             .Top = obj.mintLine     'データ行番号    --->  行
-            ' "+ +6" is a unary plus, so this is mintPos2 + 6, the same shift as the first
-            ' closing-day box. For example, mintPos2 = 100 gives 106.
-            .Left = obj.mintPos2 + +6 '＜＝＝　Left +　前との位置関係代入　    '列の位置
+            .Left = obj.mintPos2 + 6 '＜＝＝　Left +　前との位置関係代入　    '列の位置
             .TabIndex = obj.mintIndex 'Index
             .Tag = obj.mintTag       '逆ｲﾝﾃﾞｯｸｽ
 
@@ -776,7 +773,7 @@ Partial Public Class mFrmH1208SA
         With Me.txtSI17
             .Visible = True
             .Top = obj.mintLine     'データ行番号    --->  行
-            .Left = obj.mintPos2 + +6 '＜＝＝　Left +　前との位置関係代入　    '列の位置
+            .Left = obj.mintPos2 + 6 '＜＝＝　Left +　前との位置関係代入　    '列の位置
             .TabIndex = obj.mintIndex 'Index
             .Tag = obj.mintTag       '逆ｲﾝﾃﾞｯｸｽ
 
@@ -803,7 +800,7 @@ Partial Public Class mFrmH1208SA
         With Me.txtSI18
             .Visible = True
             .Top = obj.mintLine     'データ行番号    --->  行
-            .Left = obj.mintPos2 + +6 '＜＝＝　Left +　前との位置関係代入　    '列の位置
+            .Left = obj.mintPos2 + 6 '＜＝＝　Left +　前との位置関係代入　    '列の位置
             .TabIndex = obj.mintIndex 'Index
             .Tag = obj.mintTag       '逆ｲﾝﾃﾞｯｸｽ
 
@@ -830,7 +827,7 @@ Partial Public Class mFrmH1208SA
         With Me.txtSI19
             .Visible = True
             .Top = obj.mintLine     'データ行番号    --->  行
-            .Left = obj.mintPos2 + +6 '＜＝＝　Left +　前との位置関係代入　    '列の位置
+            .Left = obj.mintPos2 + 6 '＜＝＝　Left +　前との位置関係代入　    '列の位置
             .TabIndex = obj.mintIndex 'Index
             .Tag = obj.mintTag       '逆ｲﾝﾃﾞｯｸｽ
 
@@ -857,7 +854,7 @@ Partial Public Class mFrmH1208SA
         With Me.txtSI20
             .Visible = True
             .Top = obj.mintLine     'データ行番号    --->  行
-            .Left = obj.mintPos2 + +6 '＜＝＝　Left +　前との位置関係代入　    '列の位置
+            .Left = obj.mintPos2 + 6 '＜＝＝　Left +　前との位置関係代入　    '列の位置
             .TabIndex = obj.mintIndex 'Index
             .Tag = obj.mintTag       '逆ｲﾝﾃﾞｯｸｽ
 
