@@ -1,7 +1,7 @@
 Partial Public Class mFrmH1208SA
 	Inherits System.Windows.Forms.Form
 
-#Region "lostfocus項目"
+#Region "画面制御（表示レイアウト）"
 
 	''' <summary>
 	''' Places one data-driven field from row i on line mintLine: label at mintPos1, input at
@@ -553,7 +553,7 @@ Partial Public Class mFrmH1208SA
 	End Sub  '自動発注
 
 	''' <summary>
-	''' First of four order cycle fields, each taking 0 or 1. This one also positions the shared
+	''' First of seven order cycle fields, each taking 0 or 1. This one also positions the shared
 	''' cycle caption.
 	''' </summary>
 	Private Sub sub発注サイクル1(ByVal i As Integer)
@@ -576,14 +576,14 @@ Partial Public Class mFrmH1208SA
 			gudtItmNM(i) = .mstrName
 			mudtItemNM(i) = .mstrMemo2
 
-			' The cycle caption is placed only here, 22 below the first cycle field. Cycles 2 to 4
+			' The cycle caption is placed only here, 22 below the first cycle field. Cycles 2 to 7
 			' do not move it, so it follows the row of cycle 1.
 			lblSｻｲｸﾙ.Visible = True
 			lblSｻｲｸﾙ.Left = .mintPos2
 			lblSｻｲｸﾙ.Top = .mintLine + 22
 
 			' Each cycle header sits 22 above its field at the same X. For mintLine 100 the header
-			' Top is 78 and the cycle caption Top is 122. lblT2 to lblT4 follow the same rule.
+			' Top is 78 and the cycle caption Top is 122. lblT2 to lblT7 follow the same rule.
 			lblT1.Visible = True
 			lblT1.Left = .mintPos2
 			lblT1.Top = .mintLine - 22

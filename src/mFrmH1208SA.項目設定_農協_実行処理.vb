@@ -280,7 +280,7 @@ Partial Public Class mFrmH1208SA
 		For i As Integer = 2 To 67
 			cntTextBox(i).Text = ""
 		Next
-		'txtSI88  から最後まで
+		'txtSI73  から最後まで
 		For i As Integer = 73 To mintMax_項目
 			cntTextBox(i).Text = ""
 		Next
