@@ -90,17 +90,17 @@ Namespace frmSIIRE_Out
         Private Sub subCSV出力()
             Dim dt As DataTable = fncSQL_Read(gobjCommDB.mcnnMate, "SELECT * FROM m_siire WHERE @p0 = 0 OR kaisya = @p0 ORDER BY kaisya, cd", mintInKaisya)
             Dim lstCol As New List(Of Integer)
-            Dim strHead As New List(Of String)
+            Dim lstHead As New List(Of String)
             For intC As Integer = 0 To dt.Columns.Count - 1
                 Dim intItem As Integer = IIf(intC <= 66, intC + 1, intC + 6)
                 If intItem <= mintMax_項目 AndAlso mblnIn有効(intItem) AndAlso mbln有効A(intItem) Then
                     lstCol.Add(intC)
-                    strHead.Add(fncCSV値(mudtItemNM(intItem)))
+                    lstHead.Add(fncCSV値(mudtItemNM(intItem)))
                 End If
             Next
             Try
                 Using Sw As New StreamWriter(mtxtPath.Text, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
-                    Sw.WriteLine(String.Join(",", strHead))
+                    Sw.WriteLine(String.Join(",", lstHead))
                     For Each dr As DataRow In dt.Rows
                         Sw.WriteLine(String.Join(",", lstCol.ConvertAll(Function(c) fncCSV値(dr(c)))))
                     Next

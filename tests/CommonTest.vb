@@ -12,7 +12,7 @@ Public Class CommonTest
         Dim f = Ui.Open()
         Dim hp As Object = Ui.Ctl(f, "CntHP")
         Assert.Equal({"店舗番号:", "1", "端末番号:", "1", "担当者:", "1", "山田 太郎"}, CType(hp.mcntHP_NAME, String()).Skip(3).ToArray())
-        Assert.Equal(20261215 \ 10000, gintSTART_Date \ 10000)
+        Assert.Equal(Today.Year, gintSTART_Date \ 10000)
         gstrIniCSV_WRITE_PATHLast = "/tmp/last.csv"
         Ui.Key(f, Keys.F1)
         Assert.True(f.IsDisposed Or Not f.Visible)
