@@ -205,7 +205,7 @@ Partial Public Class mFrmH1208SA
             txtUbumonCD.Text = Format(CInt(mudt項目Data(82).mstrNewSet), "0")
 
 
-            ' The Fkey flags must be set before subFkey_Function applies them. Only key 3 and F実行
+            ' The Fkey flags must be set before subFkey_Function applies them. Only F中止 and F実行
             ' stay enabled during entry.
             Call sub処理区分画面設定()
             Fkey(F中止) = True
