@@ -46,7 +46,7 @@ Partial Class mFrmH1208SA
         Me.lblＮｻｲｸﾙ.Name = "lblＮｻｲｸﾙ"
         Me.lblＮｻｲｸﾙ.Size = New System.Drawing.Size(164, 16)
         Me.lblＮｻｲｸﾙ.TabIndex = 256
-        Me.lblＮｻｲｸﾙ.Text = " 0.納品日でない" & ChrW(&H3000) & "1.納品日"
+        Me.lblＮｻｲｸﾙ.Text = " 0.納品日でない　1.納品日"
         Me.lblＮｻｲｸﾙ.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblＮｻｲｸﾙ.Visible = False
         '
@@ -163,7 +163,7 @@ Partial Class mFrmH1208SA
         Me.lbl2SI66.Name = "lbl2SI66"
         Me.lbl2SI66.Size = New System.Drawing.Size(211, 22)
         Me.lbl2SI66.TabIndex = 217
-        Me.lbl2SI66.Text = "0.切捨" & ChrW(&H3000) & "1.切上" & ChrW(&H3000) & "2：四捨五入"
+        Me.lbl2SI66.Text = "0.切捨　1.切上　2：四捨五入"
         Me.lbl2SI66.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl2SI66.Visible = False
         '
