@@ -323,8 +323,8 @@ Partial Public Class mFrmH1208SA
 
         End With
 
-        ' The snapshot is taken after all keys are set up; subFkey_Function restores the panel
-        ' from it.
+        ' Fkey is the panel's own key array from here on (an array is assigned by reference, not
+        ' copied); subFkey_Function hands it back to the panel and redraws it.
         Fkey = CntFP.mcntFPintF_FUNC 'ファンクションキーの状態を保存
 
         CntFP.cntsubFP_Disp(1)                       'ファンクションパネル表示
@@ -665,8 +665,7 @@ Partial Public Class mFrmH1208SA
             CntFP.cntsubFP_Disp(1)
         ElseIf e = F郵便 Then
             Sub郵便番号新規()
-            ' The postal-code key is turned off in the saved snapshot first, so that restoring the
-            ' snapshot keeps it off.
+            ' The postal-code key is turned off before subFkey_Function redraws the panel.
             Fkey(F郵便) = False              'ファンクション変更（元に戻し）
             subFkey_Function()           'ファンクション変更（元に戻し）
             CntFP.cntsubFP_Disp(1)
